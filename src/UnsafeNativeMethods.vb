@@ -1,0 +1,61 @@
+''' <summary>
+''' The window messages and key states the editor asks for. There is no user32.dll under Mono, so
+''' each call is answered from the rich text box that owns the handle, with the message's
+''' documented meaning.
+''' </summary>
+Friend Module UnsafeNativeMethods
+
+    Friend Const EM_GETLINECOUNT As Integer = GetLineCountConstant
+    Friend Const EM_LINEINDEX As Integer = LineIndexConstant
+    Friend Const EM_LINEFROMCHAR As Integer = LineFromCharacterConstant
+
+    ''' <summary>
+    ''' EM_GETLINECOUNT gives the number of lines, EM_LINEINDEX the first character of line wParam
+    ''' (-1 for the caret's line, -1 back for a line past the end) and EM_LINEFROMCHAR the line of
+    ''' character wParam (-1 for the caret's line).
+    ''' </summary>
+    Friend Function SendMessageLong(ByVal hwnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
+        Dim box As RichTextBox = TryCast(Control.FromHandle(hwnd), RichTextBox)
+        If box Is Nothing Then Return 0
+        Dim lineCount As Integer = box.GetLineFromCharIndex(box.TextLength) + 1
+        Select Case wMsg
+            Case EM_GETLINECOUNT
+                Return lineCount
+            Case EM_LINEINDEX
+                If wParam = -1 Then wParam = box.GetLineFromCharIndex(box.SelectionStart)
+                If wParam < 0 OrElse wParam >= lineCount Then Return -1
+                Return box.GetFirstCharIndexFromLine(wParam)
+            Case EM_LINEFROMCHAR
+                If wParam = -1 Then wParam = box.SelectionStart
+                Return box.GetLineFromCharIndex(Math.Min(Math.Max(wParam, 0), box.TextLength))
+        End Select
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' 1 when Caps Lock (20) or Num Lock (144) is toggled on, else 0. Mono's text boxes have no
+    ''' overwrite mode, so Insert (45) always answers 0.
+    ''' </summary>
+    Friend Function GetKeyState(ByVal nVirtKey As Integer) As Short
+        Select Case nVirtKey
+            Case 20
+                Return If(Control.IsKeyLocked(Keys.CapsLock), 1S, 0S)
+            Case 144
+                Return If(Control.IsKeyLocked(Keys.NumLock), 1S, 0S)
+        End Select
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Mono draws each window itself and offers no desktop lock, so there is no handle to give
+    ''' and locking leaves redrawing as it is.
+    ''' </summary>
+    Friend Function GetDesktopWindow() As Integer
+        Return 0
+    End Function
+
+    Friend Function LockWindowUpdate(ByVal hwndLock As Integer) As Boolean
+        Return True
+    End Function
+
+End Module
