@@ -360,6 +360,9 @@ Partial Public Class MainForm
         ' these texts.
         StatusStriponFormMain.Items(4).Text = Now.ToShortDateString
 
+        'keep the line numbers in step with the scrolled text
+        updateLineNumberLabel()
+
         'Ceck if Caps Lock is on:
         If UnsafeNativeMethods.GetKeyState(20) = 1 Then
             ' Only an exact return of 1 shows CAPS; any other value clears the label. The NUM

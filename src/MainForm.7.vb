@@ -70,8 +70,9 @@ Partial Public Class MainForm
         ClearToolStripMenuItem.Enabled = CopyToolStripMenuItem.Enabled
 
         If ScriptRichTextBox.Enabled Then
-            ' Paste is offered only when the editor is enabled and the clipboard holds text.
-            PasteToolStripMenuItem.Enabled = Clipboard.GetDataObject().GetDataPresent(DataFormats.StringFormat)
+            ' Paste is offered only when the editor is enabled and the clipboard holds text. Mono
+            ' gives no data object at all for an empty clipboard, so ask for text directly.
+            PasteToolStripMenuItem.Enabled = Clipboard.ContainsText()
         Else
             PasteToolStripMenuItem.Enabled = False
         End If

@@ -62,11 +62,14 @@ Partial Public Class MainForm
     ''' </summary>
     Private StreamToPrint As System.IO.StreamReader
     ''' <summary>
-    ''' This is Nothing until a dialog is created. A form shown with Show is disposed when it is
-    ''' closed, so a closed instance cannot be shown again and has to be recreated. A form shown
-    ''' with ShowDialog is not disposed on close.
+    ''' The dialog's default instance, the one the quick-find box writes strLastFind into. A form
+    ''' shown with Show is disposed when it is closed, and My.Forms then makes a new one.
     ''' </summary>
-    Private FindDialog As FindDialogForm
+    Private ReadOnly Property FindDialog As FindDialogForm
+        Get
+            Return FindDialogForm
+        End Get
+    End Property
     ''' <summary>
     ''' This starts as False.
     ''' </summary>
