@@ -63,10 +63,12 @@ Module GeneralFunctionsModule
     End Sub
 
     ''' <summary>
-    ''' Starts strScriptCommand directly without the shell, so it must name an executable, and
-    ''' blocks the calling thread until the process exits. Returns CRLF-separated status lines that
-    ''' end with the "Finished" line, whether the process ran or the start failed with a
-    ''' Win32Exception.
+    ''' Splits strScriptCommand where Windows would: the program is the text before the first quote,
+    ''' the arguments are the script path after the following " " (quoted again, as the callers
+    ''' leave off its closing quote when no switches follow) and the switches after it. Starts the
+    ''' program without the shell and blocks the calling thread until it exits. Returns
+    ''' CRLF-separated status lines that end with the "Finished" line, whether the process ran or
+    ''' the start failed with a Win32Exception.
     ''' </summary>
     Friend Function RunCommandInConsole(ByVal strScriptCommand As String) As String
         Dim debugConsole As New Process()
@@ -74,7 +76,9 @@ Module GeneralFunctionsModule
 
         Try
             'Run strScriptCommand as a process and wait for it to finish
-            debugConsole.StartInfo.FileName = "" & strScriptCommand
+            Dim commandParts() As String = Split(strScriptCommand, Chr(34), 4)
+            debugConsole.StartInfo.FileName = commandParts(0)
+            debugConsole.StartInfo.Arguments = Chr(34) & commandParts(2) & Chr(34) & If(commandParts.Length > 3, commandParts(3), "")
             debugConsole.StartInfo.UseShellExecute = False
             debugConsole.EnableRaisingEvents = True
             debugConsole.Start()

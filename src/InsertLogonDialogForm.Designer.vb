@@ -686,13 +686,13 @@ Partial Class InsertLogonDialogForm
         Me.Controls.Add(Me.Line3)
         Me.Controls.Add(Me.Line4)
         Me.Controls.Add(Me.Line5)
+        Me.Controls.Add(Me.fraBannerDisplay)
+        Me.Controls.Add(Me.fraOtherOptions)
         Me.Controls.Add(Me.sWhiteBackground)
         Me.Controls.Add(Me.cmdNext)
         Me.Controls.Add(Me.cmdBack)
         Me.Controls.Add(Me.cmdCancel)
         Me.Controls.Add(Me.cmdFinish)
-        Me.Controls.Add(Me.fraBannerDisplay)
-        Me.Controls.Add(Me.fraOtherOptions)
         Me.Controls.Add(Me.Shape1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False

@@ -32,7 +32,8 @@ Public Class InsertScriptHeaderForm
 
     Private Sub cmdEnterNewWizardInfo_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdEnterNewWizardInfo.Click
         Dim strDescriptionFixed As String
-        strDescriptionFixed = txtDescription.Text
+        ' Mono's TextBox ends typed lines with LF alone; Lines splits them there as on Windows.
+        strDescriptionFixed = Join(txtDescription.Lines, vbCrLf)
         ' Each CRLF in the description gets ";" plus padding, so continuation lines stay comments
         ' and line up under the first line's text (both prefixes are 18 characters).
         strDescriptionFixed = Replace(strDescriptionFixed, vbCrLf, vbCrLf & ";                 ")

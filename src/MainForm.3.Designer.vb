@@ -23,7 +23,7 @@ Partial Class MainForm
     Friend WithEvents CurrentDate As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents FileStatus As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents ScriptRichTextBox As System.Windows.Forms.RichTextBox
+    Friend WithEvents ScriptRichTextBox As Kixtarter.ScriptEditorRichTextBox
     Friend WithEvents myLineNumberingLabel As System.Windows.Forms.Label
 
     Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel

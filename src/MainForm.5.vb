@@ -576,6 +576,8 @@ Partial Public Class MainForm
     Dim DoneAdding As Boolean
 
     RecentFilesToolStripMenuItem.DropDownItems.Clear()
+    ' The list is rebuilt from the settings into 16 blank slots, MRU0 to MRU15.
+    ReDim MostRecentlyUsedFilePathsStringArray(15)
 
     Dim ItemIndex As Integer
     Dim ZeroInt As Integer = 0

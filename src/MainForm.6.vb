@@ -9,7 +9,8 @@ Partial Public Class MainForm
     'Variables used for printing
 
     ''' <summary>
-    ''' This blanks all 16 stored slots but leaves MostRecentlyUsedFilePathsStringArray unchanged.
+    ''' This blanks all 16 stored slots, and PopulateMRUList then blanks
+    ''' MostRecentlyUsedFilePathsStringArray too.
     ''' </summary>
     Private Sub ClearOutMRU()
         My.Settings.MRU0 = ""

@@ -81,7 +81,7 @@ Partial Class MainForm
         Me.MenuStriponMainForm = New System.Windows.Forms.MenuStrip()
         Me.StatusStriponFormMain = New System.Windows.Forms.StatusStrip()
         Me.Panel1 = New System.Windows.Forms.Panel()
-        Me.ScriptRichTextBox = New System.Windows.Forms.RichTextBox()
+        Me.ScriptRichTextBox = New Kixtarter.ScriptEditorRichTextBox()
         Me.myLineNumberingLabel = New System.Windows.Forms.Label()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()

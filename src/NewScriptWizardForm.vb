@@ -82,8 +82,9 @@ Public Class NewScriptWizardForm
         End If
         ' Each line break in the description becomes a new comment line. ";" plus 17 spaces is 18
         ' characters, the same width as ";  Description:   ", so continuation lines line up under
-        ' the first line. Only CRLF breaks are continued this way.
-        strScriptDescription = Replace(txtDescription.Text, vbCrLf, vbCrLf + ";                 ")
+        ' the first line. Mono's text box breaks lines with LF where Windows gives CRLF, so both
+        ' are continued this way.
+        strScriptDescription = Replace(Replace(txtDescription.Text, vbCrLf, vbLf), vbLf, vbCrLf + ";                 ")
         Header = ";*************************************************************************"
         Header = Header + vbCrLf + ";  Script Name:   " & txtScriptName.Text
         Header = Header + vbCrLf + ";  Author:        " & txtAuthor.Text

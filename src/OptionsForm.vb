@@ -446,13 +446,13 @@ Public Class OptionsForm
 
         ' These writes are not saved here; only Save or the Reload in the next Load settles them.
         ' ColorChange stays True even if the dialog is then cancelled.
-        My.Settings.ColorCommands = My.Settings.Default.ColorCommands
-        My.Settings.ColorComments = My.Settings.Default.ColorComments
-        My.Settings.ColorFunctions = My.Settings.Default.ColorFunctions
-        My.Settings.ColorMacros = My.Settings.Default.ColorMacros
-        My.Settings.ColorOperators = My.Settings.Default.ColorOperators
-        My.Settings.ColorStrings = My.Settings.Default.ColorStrings
-        My.Settings.ColorVariables = My.Settings.Default.ColorVariables
+        My.Settings.ColorCommands = Color.FromName(My.Settings.Properties("ColorCommands").DefaultValue)
+        My.Settings.ColorComments = Color.FromName(My.Settings.Properties("ColorComments").DefaultValue)
+        My.Settings.ColorFunctions = Color.FromName(My.Settings.Properties("ColorFunctions").DefaultValue)
+        My.Settings.ColorMacros = Color.FromName(My.Settings.Properties("ColorMacros").DefaultValue)
+        My.Settings.ColorOperators = Color.FromName(My.Settings.Properties("ColorOperators").DefaultValue)
+        My.Settings.ColorStrings = Color.FromName(My.Settings.Properties("ColorStrings").DefaultValue)
+        My.Settings.ColorVariables = Color.FromName(My.Settings.Properties("ColorVariables").DefaultValue)
         ColorChange = True
         SetupColorCoding()
         ' LoadColors copies the g*Color globals and NormalRichTextFont onto the samples, so it

@@ -1,0 +1,51 @@
+' Mono's WinForms shares one X connection and the program keeps its state in module fields, so
+' the test classes run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the program's main window the way My.MyApplication does (its default instance), with
+''' what Windows always has and the settings that would open a modal dialog at start preset.
+''' </summary>
+Friend Module MainFormHost
+
+    Friend Function StartMainForm() As Kixtarter.MainForm
+        Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sDecimal", ".")
+        With Kixtarter.My.MySettings.Default
+            .GeneralShowTipsAtStartup = False
+            .Version = Kixtarter.My.Application.Info.Version.Major & ".0" & Kixtarter.My.Application.Info.Version.Minor
+            .TimesProgramRun = 0
+            .DebugLastTempFileName = ""
+        End With
+        Dim form As Kixtarter.MainForm = Kixtarter.My.MyProject.Forms.MainForm
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    ''' <summary>Closes the window without the save prompt.</summary>
+    Friend Sub CloseMainForm(ByVal form As Kixtarter.MainForm)
+        Kixtarter.GeneralFunctionsModule.DocumentChangedBoolean = False
+        form.Close()
+        form.Dispose()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Hands the next modal window (a dialog or a message box) to answer, once it is open.
+    ''' </summary>
+    Friend Sub WhenDialogOpens(ByVal answer As Action(Of Form))
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If f.Modal Then
+                                           timer.Stop()
+                                           timer.Dispose()
+                                           answer(f)
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+    End Sub
+
+End Module

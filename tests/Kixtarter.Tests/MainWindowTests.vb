@@ -1,0 +1,266 @@
+''' <summary>
+''' The main window's own jobs, each through its menu item as a user clicks it.
+''' </summary>
+Public Class MainWindowTests
+
+    Private Shared Function StartWithScript(ByVal text As String) As Kixtarter.MainForm
+        Kixtarter.My.MySettings.Default.NewScriptSkipWizard = True
+        Dim form = StartMainForm()
+        form.NewToolStripMenuItem.PerformClick()
+        form.ScriptRichTextBox.Text = text
+        Return form
+    End Function
+
+    Private Shared Sub Invoke(ByVal form As Kixtarter.MainForm, ByVal name As String, ByVal ParamArray args() As Object)
+        GetType(Kixtarter.MainForm).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, args)
+    End Sub
+
+    <Fact>
+    Public Sub StartRestoresSettings()
+        Kixtarter.My.MySettings.Default.GeneralWordWrap = True
+        Kixtarter.My.MySettings.Default.Compatibility = 363
+        Dim form = StartMainForm()
+        Try
+            Assert.True(form.WordWrapToolStripMenuItem.Checked)
+            Assert.False(form.ScriptRichTextBox.Enabled)
+            Assert.StartsWith("Kixtarter - KiXtart Script Editor - v", form.Text)
+            ' 3.63 has no FOR EACH and still has the OLE functions
+            Assert.False(form.ForEachLoopFOREACHNEXTToolStripMenuItem.Enabled)
+            Assert.True(form.OLEToolStripMenuItem.Enabled)
+        Finally
+            Kixtarter.My.MySettings.Default.GeneralWordWrap = False
+            Kixtarter.My.MySettings.Default.Compatibility = 466
+            CloseMainForm(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CloseAsksToSaveAndCancelKeepsTheScript()
+        Dim form = StartWithScript("abc")
+        Try
+            Kixtarter.GeneralFunctionsModule.DocumentChangedBoolean = True
+            Dim seen As String = Nothing
+            WhenDialogOpens(Sub(f)
+                                seen = f.Text
+                                f.DialogResult = DialogResult.Cancel
+                            End Sub)
+            form.CloseToolStripMenuItem.PerformClick()
+            Assert.Equal("Save Changes?", seen)
+            Assert.Equal("abc", form.ScriptRichTextBox.Text)
+
+            WhenDialogOpens(Sub(f) f.DialogResult = DialogResult.No)
+            form.CloseToolStripMenuItem.PerformClick()
+            Assert.False(form.ScriptRichTextBox.Enabled)
+            Assert.Equal("", form.ScriptRichTextBox.Text)
+        Finally
+            CloseMainForm(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ExitSavesTheSettings()
+        Dim form = StartWithScript("abc")
+        Dim wrap = Not form.WordWrapToolStripMenuItem.Checked
+        form.WordWrapToolStripMenuItem.PerformClick()
+        Kixtarter.GeneralFunctionsModule.DocumentChangedBoolean = False
+        form.ExitToolStripMenuItem.PerformClick()
+        Assert.True(form.IsDisposed)
+        Kixtarter.My.MySettings.Default.Reload()
+        Assert.Equal(wrap, Kixtarter.My.MySettings.Default.GeneralWordWrap)
+    End Sub
+
+    <Fact>
+    Public Sub CutCopyPasteClearSelectAll()
+        Dim form = StartWithScript("one two")
+        Try
+            ' as the box's SelectionChanged does when the user selects
+            form.ScriptRichTextBox.Select(0, 3)
+            Invoke(form, "SetupCutCopyPaste")
+            form.CopyToolStripMenuItem.PerformClick()
+            Assert.Equal("one", Clipboard.GetText())
+            form.ScriptRichTextBox.Select(4, 3)
+            Invoke(form, "SetupCutCopyPaste")
+            form.CutToolStripMenuItem.PerformClick()
+            Assert.Equal("one ", form.ScriptRichTextBox.Text)
+            form.ScriptRichTextBox.Select(0, 0)
+            Invoke(form, "SetupCutCopyPaste")
+            form.PasteToolStripMenuItem.PerformClick()
+            Assert.Equal("twoone ", form.ScriptRichTextBox.Text)
+            form.SelectAllToolStripMenuItem.PerformClick()
+            Assert.Equal(7, form.ScriptRichTextBox.SelectionLength)
+            ' a selection enables the toolbar's Cut button, none disables it
+            Invoke(form, "SetupCutCopyPaste")
+            Assert.True(form.ToolbarOnMainForm.Items(4).Enabled)
+            form.ClearToolStripMenuItem.PerformClick()
+            Assert.Equal("", form.ScriptRichTextBox.Text)
+            Invoke(form, "SetupCutCopyPaste")
+            Assert.False(form.ToolbarOnMainForm.Items(4).Enabled)
+        Finally
+            CloseMainForm(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FindReplaceAndFindAgainAfterClosingTheDialog()
+        Dim form = StartWithScript("x = 1" & vbLf & "x = 2" & vbLf)
+        Try
+            form.FindToolStripMenuItem.PerformClick()
+            Dim dialog = Kixtarter.My.MyProject.Forms.FindDialogForm
+            dialog.txtFindMulti.Text = "x"
+            dialog.cmdFind.PerformClick()
+            Assert.Equal(0, form.ScriptRichTextBox.SelectionStart)
+            dialog.cmdFind.PerformClick()
+            Assert.Equal(6, form.ScriptRichTextBox.SelectionStart)
+            ' the first Replace click opens the replace panel
+            dialog.cmdReplace.PerformClick()
+            dialog.txtReplaceMulti.Text = "y"
+            form.ScriptRichTextBox.Select(0, 0)
+            Dim finished As String = Nothing
+            WhenDialogOpens(Sub(f)
+                                finished = f.Text
+                                f.Close()
+                            End Sub)
+            dialog.cmdReplaceAll.PerformClick()
+            Assert.Equal("Replace All Finished", finished)
+            Assert.Equal("y = 1" & vbLf & "y = 2" & vbLf, form.ScriptRichTextBox.Text)
+
+            ' closed with its title bar's X, the dialog comes back for the next Find
+            dialog.Close()
+            Application.DoEvents()
+            Invoke(form, "MainForm_Activated", form, EventArgs.Empty)
+            form.FindToolStripMenuItem.PerformClick()
+            Dim again = Kixtarter.My.MyProject.Forms.FindDialogForm
+            Assert.NotSame(dialog, again)
+            form.ScriptRichTextBox.Select(0, 0)
+            again.txtFindMulti.Text = "2"
+            again.cmdFind.PerformClick()
+            Assert.Equal(10, form.ScriptRichTextBox.SelectionStart)
+            again.Close()
+        Finally
+            CloseMainForm(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub QuickFindMovesToEachMatchThenTurnsPink()
+        Dim form = StartWithScript("ab ab")
+        Try
+            form.FindToolStripTextBox.Text = "ab"
+            Invoke(form, "FindToolStripTextBox_KeyDown", form.FindToolStripTextBox, New KeyEventArgs(Keys.Enter))
+            Assert.Equal(0, form.ScriptRichTextBox.SelectionStart)
+            Invoke(form, "FindToolStripTextBox_KeyDown", form.FindToolStripTextBox, New KeyEventArgs(Keys.Enter))
+            Assert.Equal(3, form.ScriptRichTextBox.SelectionStart)
+            Invoke(form, "FindToolStripTextBox_KeyDown", form.FindToolStripTextBox, New KeyEventArgs(Keys.Enter))
+            Assert.Equal(Color.Pink, form.FindToolStripTextBox.BackColor)
+        Finally
+            CloseMainForm(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub GoToLineFromTheDialogAndTheToolbar()
+        Dim form = StartWithScript("a" & vbLf & "bb" & vbLf & "ccc" & vbLf)
+        Try
+            WhenDialogOpens(Sub(f)
+                                Dim dialog = DirectCast(f, Kixtarter.GoToForm)
+                                dialog.optLine.Checked = True
+                                dialog.txtLineNumber.Text = "3"
+                                dialog.cmdGo.PerformClick()
+                            End Sub)
+            form.GoToToolStripMenuItem.PerformClick()
+            Assert.Equal(5, form.ScriptRichTextBox.SelectionStart)
+            Assert.Equal("Ln 3, Col 1", form.LineColumnToolStripLabel.Text)
+
+            form.GoToLineNumberToolStripTextBox.Text = "2"
+            Invoke(form, "GoToLineNumberToolStripTextBox_KeyDown", form.GoToLineNumberToolStripTextBox, New KeyEventArgs(Keys.Enter))
+            Assert.Equal(2, form.ScriptRichTextBox.SelectionStart)
+        Finally
+            CloseMainForm(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub IndentAndOutdentTheSelectedLines()
+        Dim form = StartWithScript("a" & vbLf & "b" & vbLf & "c")
+        Try
+            form.ScriptRichTextBox.Select(0, 3)
+            form.IndentToolStripMenuItem.PerformClick()
+            Assert.Equal(vbTab & "a" & vbLf & vbTab & "b" & vbLf & "c", form.ScriptRichTextBox.Text)
+            form.ScriptRichTextBox.Select(0, 5)
+            form.OutdentToolStripMenuItem.PerformClick()
+            Assert.Equal("a" & vbLf & "b" & vbLf & "c", form.ScriptRichTextBox.Text)
+        Finally
+            CloseMainForm(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CommentAndUncommentTheSelectedLines()
+        Dim form = StartWithScript("a" & vbLf & "  b")
+        Try
+            form.ScriptRichTextBox.Select(0, 5)
+            form.CommentToolStripMenuItem.PerformClick()
+            Assert.Equal(";a" & vbLf & ";  b", form.ScriptRichTextBox.Text)
+            form.ScriptRichTextBox.Select(0, 7)
+            form.UncommentToolStripMenuItem.PerformClick()
+            Assert.Equal("a" & vbLf & "  b", form.ScriptRichTextBox.Text)
+        Finally
+            CloseMainForm(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub WordWrapAndLineNumbers()
+        Dim form = StartWithScript(String.Join(vbLf, Enumerable.Range(1, 100)))
+        Try
+            Dim wrap = form.WordWrapToolStripMenuItem.Checked
+            form.WordWrapToolStripMenuItem.PerformClick()
+            Assert.Equal(Not wrap, form.ScriptRichTextBox.WordWrap)
+
+            If Not form.DisplayLineNumbersToolStripMenuItem.Checked Then form.DisplayLineNumbersToolStripMenuItem.PerformClick()
+            Assert.True(form.myLineNumberingLabel.Visible)
+            form.updateLineNumberLabel()
+            Assert.StartsWith("1" & vbCrLf & "2" & vbCrLf, form.myLineNumberingLabel.Text)
+            ' scrolled to the end, the numbers follow the text
+            form.ScriptRichTextBox.Select(form.ScriptRichTextBox.TextLength, 0)
+            form.ScriptRichTextBox.ScrollToCaret()
+            Application.DoEvents()
+            form.updateLineNumberLabel()
+            Assert.Contains("100" & vbCrLf, form.myLineNumberingLabel.Text)
+            Assert.False(form.myLineNumberingLabel.Text.StartsWith("1" & vbCrLf))
+            form.DisplayLineNumbersToolStripMenuItem.PerformClick()
+            Assert.False(form.myLineNumberingLabel.Visible)
+        Finally
+            CloseMainForm(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub InsertTemplatesAtTheCaret()
+        Dim form = StartWithScript("")
+        Try
+            form.SystemBeepBEEPToolStripMenuItem.PerformClick()
+            Assert.Equal("BEEP ", form.ScriptRichTextBox.Text, ignoreCase:=True)
+            form.TodaysDateTimeToolStripMenuItem.PerformClick()
+            Assert.EndsWith(" " & Date.Now.ToString("d"), form.ScriptRichTextBox.Text.Substring(0, 5 + Date.Now.ToString("d").Length), StringComparison.OrdinalIgnoreCase)
+        Finally
+            CloseMainForm(form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub StatusBarShowsDateAndCaret()
+        Dim form = StartWithScript("ab" & vbLf & "cde")
+        Try
+            form.ScriptRichTextBox.Select(5, 0)
+            Invoke(form, "UpdateCursorInformation")
+            Invoke(form, "TimerForStatusBar_Tick", form.TimerForStatusBar, EventArgs.Empty)
+            Assert.Equal("Ln 2, Col 3", form.LineColumnToolStripLabel.Text)
+            Assert.Equal(Date.Now.ToShortDateString, form.StatusStriponFormMain.Items(4).Text)
+            Assert.Equal("Editing New File", form.StatusStriponFormMain.Items(5).Text)
+        Finally
+            CloseMainForm(form)
+        End Try
+    End Sub
+
+End Class
