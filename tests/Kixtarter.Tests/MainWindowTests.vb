@@ -35,6 +35,17 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub DefaultColoursAndFontSurviveASave()
+        With Kixtarter.My.MySettings.Default
+            .Reset()
+            .Save()
+            .Reload()
+            Assert.Equal(Color.Green.ToArgb, .ColorComments.ToArgb)
+            Assert.Equal(9.75F, .GeneralFont.Size)
+        End With
+    End Sub
+
+    <Fact>
     Public Sub CloseAsksToSaveAndCancelKeepsTheScript()
         Dim form = StartWithScript("abc")
         Try
