@@ -34,24 +34,6 @@ Public Class FileJobsTests
         GetType(Control).GetMethod(onName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {args})
     End Sub
 
-    ''' <summary>Answers Mono's file dialog: types a name into it and presses its OK button.</summary>
-    Private Shared Sub AnswerFileDialog(ByVal f As Form, ByVal fileName As String)
-        For Each c As Control In AllControls(f)
-            Dim combo As ComboBox = TryCast(c, ComboBox)
-            If combo IsNot Nothing AndAlso combo.DropDownStyle = ComboBoxStyle.DropDown Then combo.Text = fileName
-        Next
-        CType(f.AcceptButton, Button).PerformClick()
-    End Sub
-
-    Private Shared Iterator Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
-        For Each c As Control In parent.Controls
-            Yield c
-            For Each child As Control In AllControls(c)
-                Yield child
-            Next
-        Next
-    End Function
-
     Private Shared Function MenuTexts(ByVal menu As ToolStripMenuItem) As String()
         Return (From item As ToolStripItem In menu.DropDownItems Select item.Text).ToArray()
     End Function

@@ -48,4 +48,22 @@ Friend Module MainFormHost
         timer.Start()
     End Sub
 
+    ''' <summary>Answers Mono's file dialog: types a name into it and presses its OK button.</summary>
+    Friend Sub AnswerFileDialog(ByVal f As Form, ByVal fileName As String)
+        For Each c As Control In AllControls(f)
+            Dim combo As ComboBox = TryCast(c, ComboBox)
+            If combo IsNot Nothing AndAlso combo.DropDownStyle = ComboBoxStyle.DropDown Then combo.Text = fileName
+        Next
+        CType(f.AcceptButton, Button).PerformClick()
+    End Sub
+
+    Friend Iterator Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        For Each c As Control In parent.Controls
+            Yield c
+            For Each child As Control In AllControls(c)
+                Yield child
+            Next
+        Next
+    End Function
+
 End Module

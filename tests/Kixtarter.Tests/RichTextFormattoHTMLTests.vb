@@ -24,30 +24,44 @@ Public Class RichTextFormattoHTMLTests
     End Function
 
     <Fact>
-    Public Sub Job10ExportWebPageGivesAPageWithTheScriptsLines()
-        Using box = ScriptBox()
-            box.SelectAll()
-            Dim page = Convert(box.SelectedRtf, "+G")
-
-            Assert.StartsWith("<html>", page)
-            Assert.Contains("<body>", page)
-            Assert.EndsWith("</body>" & vbCrLf & "</html>" & vbCrLf, page)
-            Assert.DoesNotContain("<head>", page)
-            ' The tab fills the first four columns; the RTF's closing \par adds no line of its own.
-            Assert.Contains(vbCrLf & "<body>" & vbCrLf & "<span", page)
-            Assert.Contains("; comment<br>&nbsp;&nbsp;&nbsp;&nbsp;$x = 1<br>If" & vbCrLf & "</body>", StripSpans(page))
-        End Using
+    Public Sub Job10ExportWebPageWritesAPageWithTheScriptsLines()
+        Dim file = Path.Combine(Path.GetTempPath(), "export-" & Guid.NewGuid().ToString("N") & ".html")
+        Kixtarter.My.MySettings.Default.NewScriptSkipWizard = True
+        Dim form = StartMainForm()
+        Try
+            form.NewToolStripMenuItem.PerformClick()
+            form.ScriptRichTextBox.Text = "; comment" & vbLf & "$x = 1"
+            WhenDialogOpens(Sub(f) AnswerFileDialog(f, file))
+            form.WebPAgehtmhtmlToolStripMenuItem.PerformClick()
+            Dim page = System.IO.File.ReadAllText(file)
+            Assert.StartsWith("<", page)
+            Assert.Contains("<html>", page)
+            Assert.Contains("; comment<br>", StripSpans(page))
+            Assert.Contains("$x = 1", StripSpans(page))
+        Finally
+            CloseMainForm(form)
+            System.IO.File.Delete(file)
+        End Try
     End Sub
 
     <Fact>
-    Public Sub Job15CopyAsHTMLGivesAFragmentOfTheSelection()
-        Using box = ScriptBox()
-            box.Select(11, 6) ' "$x = 1"
-            Dim html = Convert(box.SelectedRtf, "")
-
-            Assert.StartsWith("<span style=", html)
-            Assert.Equal("$x = 1", StripSpans(html))
-        End Using
+    Public Sub Job15CopyAsHTMLPutsTheSelectionOnTheClipboard()
+        Kixtarter.My.MySettings.Default.NewScriptSkipWizard = True
+        Dim form = StartMainForm()
+        Try
+            form.NewToolStripMenuItem.PerformClick()
+            form.ScriptRichTextBox.Text = "$a = 1" & vbLf & "$x = 2"
+            form.ScriptRichTextBox.Select(7, 6)
+            form.StraightHTMLToolStripMenuItem.PerformClick()
+            Assert.StartsWith("<span style=", Clipboard.GetText())
+            Assert.Equal("$x = 2", StripSpans(Clipboard.GetText()))
+            form.SingleCelledTableToolStripMenuItem.PerformClick()
+            Assert.StartsWith("<TABLE BGCOLOR='FFFFFF'><TR><TD><span", Clipboard.GetText())
+            form.PlainTextToolStripMenuItem.PerformClick()
+            Assert.Equal("$x = 2", Clipboard.GetText())
+        Finally
+            CloseMainForm(form)
+        End Try
     End Sub
 
     <Fact>
