@@ -18,11 +18,6 @@ Public Class FileJobsTests
         Return file
     End Function
 
-    ''' <summary>Calls a private member of the main form, where no menu reaches it.</summary>
-    Private Shared Function CallPrivate(ByVal target As Object, ByVal name As String, ParamArray args() As Object) As Object
-        Return target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
-    End Function
-
     ''' <summary>Opens a file the way a recent file, a favorite or the command line does.</summary>
     Private Shared Sub OpenPath(ByVal form As Kixtarter.MainForm, ByVal file As String, Optional ByVal mode As String = "New")
         Kixtarter.GeneralFunctionsModule.PassedCommandString = file

@@ -30,14 +30,44 @@ Friend Module MainFormHost
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Starts the window with a new script holding text, the wizard skipped.</summary>
+    Friend Function StartWithScript(ByVal text As String) As Kixtarter.MainForm
+        Kixtarter.My.MySettings.Default.NewScriptSkipWizard = True
+        Dim form = StartMainForm()
+        form.NewToolStripMenuItem.PerformClick()
+        form.ScriptRichTextBox.Text = text
+        Return form
+    End Function
+
+    ''' <summary>Calls a private member of the program, where no menu reaches it.</summary>
+    Friend Function CallPrivate(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
+        Return target.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, args)
+    End Function
+
+    ''' <summary>
+    ''' Answers the first open window that matches, once it is shown. It can reach a message box
+    ''' raised over a dialog that is itself modal.
+    ''' </summary>
+    Friend Sub WhenFormOpens(ByVal match As Func(Of Form, Boolean), ByVal answer As Action(Of Form))
+        WhenAnyFormMatches(Function(f) f.Visible AndAlso match(f), answer)
+    End Sub
+
+    Friend Sub WhenFormOpens(Of T As Form)(ByVal answer As Action(Of T))
+        WhenFormOpens(Function(f) TypeOf f Is T, Sub(f) answer(DirectCast(f, T)))
+    End Sub
+
     ''' <summary>
     ''' Hands the next modal window (a dialog or a message box) to answer, once it is open.
     ''' </summary>
     Friend Sub WhenDialogOpens(ByVal answer As Action(Of Form))
+        WhenAnyFormMatches(Function(f) f.Modal, answer)
+    End Sub
+
+    Private Sub WhenAnyFormMatches(ByVal match As Func(Of Form, Boolean), ByVal answer As Action(Of Form))
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms
-                                       If f.Modal Then
+                                       If match(f) Then
                                            timer.Stop()
                                            timer.Dispose()
                                            answer(f)

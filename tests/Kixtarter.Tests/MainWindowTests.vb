@@ -3,18 +3,6 @@
 ''' </summary>
 Public Class MainWindowTests
 
-    Private Shared Function StartWithScript(ByVal text As String) As Kixtarter.MainForm
-        Kixtarter.My.MySettings.Default.NewScriptSkipWizard = True
-        Dim form = StartMainForm()
-        form.NewToolStripMenuItem.PerformClick()
-        form.ScriptRichTextBox.Text = text
-        Return form
-    End Function
-
-    Private Shared Sub Invoke(ByVal form As Kixtarter.MainForm, ByVal name As String, ByVal ParamArray args() As Object)
-        GetType(Kixtarter.MainForm).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, args)
-    End Sub
-
     <Fact>
     Public Sub StartRestoresSettings()
         Kixtarter.My.MySettings.Default.GeneralWordWrap = True
@@ -86,25 +74,25 @@ Public Class MainWindowTests
         Try
             ' as the box's SelectionChanged does when the user selects
             form.ScriptRichTextBox.Select(0, 3)
-            Invoke(form, "SetupCutCopyPaste")
+            CallPrivate(form, "SetupCutCopyPaste")
             form.CopyToolStripMenuItem.PerformClick()
             Assert.Equal("one", Clipboard.GetText())
             form.ScriptRichTextBox.Select(4, 3)
-            Invoke(form, "SetupCutCopyPaste")
+            CallPrivate(form, "SetupCutCopyPaste")
             form.CutToolStripMenuItem.PerformClick()
             Assert.Equal("one ", form.ScriptRichTextBox.Text)
             form.ScriptRichTextBox.Select(0, 0)
-            Invoke(form, "SetupCutCopyPaste")
+            CallPrivate(form, "SetupCutCopyPaste")
             form.PasteToolStripMenuItem.PerformClick()
             Assert.Equal("twoone ", form.ScriptRichTextBox.Text)
             form.SelectAllToolStripMenuItem.PerformClick()
             Assert.Equal(7, form.ScriptRichTextBox.SelectionLength)
             ' a selection enables the toolbar's Cut button, none disables it
-            Invoke(form, "SetupCutCopyPaste")
+            CallPrivate(form, "SetupCutCopyPaste")
             Assert.True(form.ToolbarOnMainForm.Items(4).Enabled)
             form.ClearToolStripMenuItem.PerformClick()
             Assert.Equal("", form.ScriptRichTextBox.Text)
-            Invoke(form, "SetupCutCopyPaste")
+            CallPrivate(form, "SetupCutCopyPaste")
             Assert.False(form.ToolbarOnMainForm.Items(4).Enabled)
         Finally
             CloseMainForm(form)
@@ -138,7 +126,7 @@ Public Class MainWindowTests
             ' closed with its title bar's X, the dialog comes back for the next Find
             dialog.Close()
             Application.DoEvents()
-            Invoke(form, "MainForm_Activated", form, EventArgs.Empty)
+            CallPrivate(form, "MainForm_Activated", form, EventArgs.Empty)
             form.FindToolStripMenuItem.PerformClick()
             Dim again = Kixtarter.My.MyProject.Forms.FindDialogForm
             Assert.NotSame(dialog, again)
@@ -157,11 +145,11 @@ Public Class MainWindowTests
         Dim form = StartWithScript("ab ab")
         Try
             form.FindToolStripTextBox.Text = "ab"
-            Invoke(form, "FindToolStripTextBox_KeyDown", form.FindToolStripTextBox, New KeyEventArgs(Keys.Enter))
+            CallPrivate(form, "FindToolStripTextBox_KeyDown", form.FindToolStripTextBox, New KeyEventArgs(Keys.Enter))
             Assert.Equal(0, form.ScriptRichTextBox.SelectionStart)
-            Invoke(form, "FindToolStripTextBox_KeyDown", form.FindToolStripTextBox, New KeyEventArgs(Keys.Enter))
+            CallPrivate(form, "FindToolStripTextBox_KeyDown", form.FindToolStripTextBox, New KeyEventArgs(Keys.Enter))
             Assert.Equal(3, form.ScriptRichTextBox.SelectionStart)
-            Invoke(form, "FindToolStripTextBox_KeyDown", form.FindToolStripTextBox, New KeyEventArgs(Keys.Enter))
+            CallPrivate(form, "FindToolStripTextBox_KeyDown", form.FindToolStripTextBox, New KeyEventArgs(Keys.Enter))
             Assert.Equal(Color.Pink, form.FindToolStripTextBox.BackColor)
         Finally
             CloseMainForm(form)
@@ -183,7 +171,7 @@ Public Class MainWindowTests
             Assert.Equal("Ln 3, Col 1", form.LineColumnToolStripLabel.Text)
 
             form.GoToLineNumberToolStripTextBox.Text = "2"
-            Invoke(form, "GoToLineNumberToolStripTextBox_KeyDown", form.GoToLineNumberToolStripTextBox, New KeyEventArgs(Keys.Enter))
+            CallPrivate(form, "GoToLineNumberToolStripTextBox_KeyDown", form.GoToLineNumberToolStripTextBox, New KeyEventArgs(Keys.Enter))
             Assert.Equal(2, form.ScriptRichTextBox.SelectionStart)
         Finally
             CloseMainForm(form)
@@ -264,8 +252,8 @@ Public Class MainWindowTests
         Dim form = StartWithScript("ab" & vbLf & "cde")
         Try
             form.ScriptRichTextBox.Select(5, 0)
-            Invoke(form, "UpdateCursorInformation")
-            Invoke(form, "TimerForStatusBar_Tick", form.TimerForStatusBar, EventArgs.Empty)
+            CallPrivate(form, "UpdateCursorInformation")
+            CallPrivate(form, "TimerForStatusBar_Tick", form.TimerForStatusBar, EventArgs.Empty)
             Assert.Equal("Ln 2, Col 3", form.LineColumnToolStripLabel.Text)
             Assert.Equal(Date.Now.ToShortDateString, form.StatusStriponFormMain.Items(4).Text)
             Assert.Equal("Editing New File", form.StatusStriponFormMain.Items(5).Text)

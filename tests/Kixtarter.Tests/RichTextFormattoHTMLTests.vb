@@ -26,11 +26,8 @@ Public Class RichTextFormattoHTMLTests
     <Fact>
     Public Sub Job10ExportWebPageWritesAPageWithTheScriptsLines()
         Dim file = Path.Combine(Path.GetTempPath(), "export-" & Guid.NewGuid().ToString("N") & ".html")
-        Kixtarter.My.MySettings.Default.NewScriptSkipWizard = True
-        Dim form = StartMainForm()
+        Dim form = StartWithScript("; comment" & vbLf & "$x = 1")
         Try
-            form.NewToolStripMenuItem.PerformClick()
-            form.ScriptRichTextBox.Text = "; comment" & vbLf & "$x = 1"
             WhenDialogOpens(Sub(f) AnswerFileDialog(f, file))
             form.WebPAgehtmhtmlToolStripMenuItem.PerformClick()
             Dim page = System.IO.File.ReadAllText(file)
@@ -46,11 +43,8 @@ Public Class RichTextFormattoHTMLTests
 
     <Fact>
     Public Sub Job15CopyAsHTMLPutsTheSelectionOnTheClipboard()
-        Kixtarter.My.MySettings.Default.NewScriptSkipWizard = True
-        Dim form = StartMainForm()
+        Dim form = StartWithScript("$a = 1" & vbLf & "$x = 2")
         Try
-            form.NewToolStripMenuItem.PerformClick()
-            form.ScriptRichTextBox.Text = "$a = 1" & vbLf & "$x = 2"
             form.ScriptRichTextBox.Select(7, 6)
             form.StraightHTMLToolStripMenuItem.PerformClick()
             Assert.StartsWith("<span style=", Clipboard.GetText())

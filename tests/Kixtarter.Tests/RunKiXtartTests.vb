@@ -8,7 +8,6 @@ Imports Kixtarter
 Public Class RunKiXtartTests
 
     Private Shared ReadOnly Kix As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Kix32.exe")
-    Private Const Flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
 
     Private Shared Function NewForm(ByVal scriptPath As String) As MainForm
         Assert.True(IO.File.Exists(Kix), Kix & " is built with the solution")
@@ -30,12 +29,12 @@ Public Class RunKiXtartTests
     End Function
 
     Private Shared Function RunScript(ByVal form As MainForm, ByVal runmode As Short) As String
-        GetType(MainForm).GetMethod("RunScript", Flags).Invoke(form, New Object() {runmode})
+        CallPrivate(form, "RunScript", runmode)
         Return GeneralFunctionsModule.myDebugInfo
     End Function
 
     Private Shared Function Pretokenize(ByVal form As MainForm) As String
-        GetType(MainForm).GetMethod("PretokenizeScriptToolStripMenuItem_Click", Flags).Invoke(form, New Object() {form, EventArgs.Empty})
+        CallPrivate(form, "PretokenizeScriptToolStripMenuItem_Click", form, EventArgs.Empty)
         Return GeneralFunctionsModule.myDebugInfo
     End Function
 
@@ -105,13 +104,10 @@ Public Class RunKiXtartTests
     <Fact>
     Public Sub PretokenizeWithPasswordAsksForItAndMasksItInTheLog()
         Dim script As String = SavedScript()
-        Using form As MainForm = NewForm(script), answer As New Timer()
+        Using form As MainForm = NewForm(script)
             form.PromptForAPassworduToolStripMenuItem.Checked = True
-            answer.Interval = 200
-            AddHandler answer.Tick, Sub() AnswerInputBox("s3cret")
-            answer.Start()
+            WhenDialogOpens(Sub(box) AnswerInputBox(box, "s3cret"))
             Dim log As String = Pretokenize(form)
-            answer.Stop()
             Assert.Contains("- Script will be protected with a password...", log)
             Assert.Contains(script & """ -u:**** -t" & vbCrLf, log)
             Assert.DoesNotContain("s3cret", log)
@@ -120,26 +116,12 @@ Public Class RunKiXtartTests
         IO.File.Delete(script)
     End Sub
 
-    ''' <summary>Types the text into the open input box and presses its OK button.</summary>
-    Private Shared Sub AnswerInputBox(ByVal text As String)
-        For Each box As Form In Application.OpenForms
-            If Not box.Modal Then Continue For
-            Dim ok As Button = Nothing
-            For Each c As Control In AllControls(box)
-                If TypeOf c Is TextBox Then c.Text = text
-                If TypeOf c Is Button AndAlso c.Text.Replace("&", "") = "OK" Then ok = DirectCast(c, Button)
-            Next
-            If ok IsNot Nothing Then ok.PerformClick() : Exit Sub
+    ''' <summary>Types the text into the input box and presses its OK button.</summary>
+    Private Shared Sub AnswerInputBox(ByVal box As Form, ByVal text As String)
+        For Each c As Control In AllControls(box)
+            If TypeOf c Is TextBox Then c.Text = text
         Next
+        AllControls(box).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick()
     End Sub
-
-    Private Shared Iterator Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
-        For Each c As Control In parent.Controls
-            Yield c
-            For Each child As Control In AllControls(c)
-                Yield child
-            Next
-        Next
-    End Function
 
 End Class

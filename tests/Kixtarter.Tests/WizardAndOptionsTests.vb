@@ -3,39 +3,6 @@
 ''' </summary>
 Public Class WizardAndOptionsTests
 
-    ''' <summary>
-    ''' Answers the first open window that matches, once it is shown. Unlike WhenDialogOpens it can
-    ''' reach a message box raised over a dialog that is itself modal.
-    ''' </summary>
-    Private Shared Sub WhenFormOpens(ByVal match As Func(Of Form, Boolean), ByVal answer As Action(Of Form))
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If f.Visible AndAlso match(f) Then
-                                           timer.Stop()
-                                           timer.Dispose()
-                                           answer(f)
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-    End Sub
-
-    Private Shared Sub WhenFormOpens(Of T As Form)(ByVal answer As Action(Of T))
-        WhenFormOpens(Function(f) TypeOf f Is T, Sub(f) answer(DirectCast(f, T)))
-    End Sub
-
-    ''' <summary>Opens a blank script so the Insert menu is enabled.</summary>
-    Private Shared Function StartWithBlankScript() As Kixtarter.MainForm
-        Dim form = StartMainForm()
-        Dim skip = Kixtarter.My.MySettings.Default.NewScriptSkipWizard
-        Kixtarter.My.MySettings.Default.NewScriptSkipWizard = True
-        form.NewToolStripMenuItem.PerformClick()
-        Kixtarter.My.MySettings.Default.NewScriptSkipWizard = skip
-        Return form
-    End Function
-
     Private Shared Function EditorText(ByVal form As Kixtarter.MainForm) As String
         Return form.ScriptRichTextBox.Text.Replace(vbCr, "")
     End Function
@@ -50,22 +17,13 @@ Public Class WizardAndOptionsTests
     Public Sub TextFromAFileShowsTheFileAndInsertsAllOrTheSelection()
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "wizard-insert.kix")
         File.WriteAllText(path, "; sample" & vbCrLf & "$a = 1" & vbCrLf)
-        Dim form = StartWithBlankScript()
+        Dim form = StartWithScript("")
         Try
             Dim preview As String = Nothing
             For Each selectionOnly In {False, True}
                 WhenFormOpens(Function(f) f.Text = "Insert File...",
                               Sub(dialog)
                                   ' The open-file dialog: type the name and press Open.
-                                  Dim all = New List(Of Control)
-                                  Dim walk As Action(Of Control) = Sub(c)
-                                                                       all.Add(c)
-                                                                       For Each child As Control In c.Controls
-                                                                           walk(child)
-                                                                       Next
-                                                                   End Sub
-                                  walk(dialog)
-                                  all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
                                   WhenFormOpens(Of Kixtarter.InsertTextFromFileForm)(
                                       Sub(f)
                                           preview = f.txtTextToInsert.Text.Replace(vbCr, "")
@@ -77,7 +35,7 @@ Public Class WizardAndOptionsTests
                                               f.cmdInsertAllText.PerformClick()
                                           End If
                                       End Sub)
-                                  all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                                  AnswerFileDialog(dialog, path)
                               End Sub)
                 form.TextFromAFileToolStripMenuItem.PerformClick()
             Next
@@ -91,7 +49,7 @@ Public Class WizardAndOptionsTests
 
     <Fact>
     Public Sub MessageBoxWizardInsertsTheMessageBoxLine()
-        Dim form = StartWithBlankScript()
+        Dim form = StartWithScript("")
         Try
             WhenFormOpens(Of Kixtarter.InsertMessageBoxForm)(
                 Sub(f)
@@ -126,7 +84,7 @@ Public Class WizardAndOptionsTests
     <InlineData("input", "AbortRetryandIgnore", "Info", "Third", True, "$MessageResponse=MESSAGEBOX(""m"",""t"",4674,0)")>
     <InlineData("none", "OKOnly", "Stop", "First", False, "MESSAGEBOX(""This is where your message will go"",""Message Box Title"",16,0)")>
     Public Sub MessageBoxStyleNumberSumsTheChoices(ByVal input As String, ByVal buttons As String, ByVal icon As String, ByVal defaultButton As String, ByVal modal As Boolean, ByVal expected As String)
-        Dim form = StartWithBlankScript()
+        Dim form = StartWithScript("")
         Try
             WhenFormOpens(Of Kixtarter.InsertMessageBoxForm)(
                 Sub(f)
@@ -154,7 +112,7 @@ Public Class WizardAndOptionsTests
 
     <Fact>
     Public Sub DriveMappingWizardInsertsTheUseLine()
-        Dim form = StartWithBlankScript()
+        Dim form = StartWithScript("")
         Try
             WhenFormOpens(Of Kixtarter.InsertDriveMappingForm)(
                 Sub(f)
@@ -178,7 +136,7 @@ Public Class WizardAndOptionsTests
     ''' </summary>
     <Fact>
     Public Sub DriveMappingWithoutAShareWarnsAndCancelInsertsNothing()
-        Dim form = StartWithBlankScript()
+        Dim form = StartWithScript("")
         Try
             Dim warning As String = Nothing
             Dim header As String = Nothing
@@ -206,7 +164,7 @@ Public Class WizardAndOptionsTests
 
     <Fact>
     Public Sub LoginBannerWizardInsertsTheBanner()
-        Dim form = StartWithBlankScript()
+        Dim form = StartWithScript("")
         Try
             Dim bannerPanelShown As Boolean
             WhenFormOpens(Of Kixtarter.InsertLogonDialogForm)(
@@ -242,7 +200,7 @@ Public Class WizardAndOptionsTests
     ''' <summary>Light colours add "+"; the domain box swaps the logged-on line.</summary>
     <Fact>
     Public Sub LoginBannerLightColourAndDomainLines()
-        Dim form = StartWithBlankScript()
+        Dim form = StartWithScript("")
         Try
             WhenFormOpens(Of Kixtarter.InsertLogonDialogForm)(
                 Sub(f)
@@ -264,7 +222,7 @@ Public Class WizardAndOptionsTests
 
     <Fact>
     Public Sub ScriptHeaderGoesAtTheStartWithEachDescriptionLineCommented()
-        Dim form = StartWithBlankScript()
+        Dim form = StartWithScript("")
         Dim useAuthor = Kixtarter.My.MySettings.Default.NewScriptUseAuthor
         Dim author = Kixtarter.My.MySettings.Default.NewScriptAuthorName
         Try
@@ -303,7 +261,7 @@ Public Class WizardAndOptionsTests
         Using key = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\WizardTest")
             key.SetValue("Greeting", "hello")
         End Using
-        Dim form = StartWithBlankScript()
+        Dim form = StartWithScript("")
         Try
             Dim shownValue As String = Nothing
             WhenFormOpens(Of Kixtarter.InsertRegistryAccessForm)(
@@ -348,7 +306,7 @@ Public Class WizardAndOptionsTests
     <InlineData(True, "$ReturnCode=WRITEVALUE(""HKEY_LOCAL_MACHINE\Software\X"",""Size"",""  42"",""REG_DWORD"")")>
     <InlineData(False, "$ReturnCode=ADDKEY(""HKEY_LOCAL_MACHINE\Software\X"")")>
     Public Sub RegistryWizardWriteAndAddKeyLines(ByVal write As Boolean, ByVal expected As String)
-        Dim form = StartWithBlankScript()
+        Dim form = StartWithScript("")
         Try
             WhenFormOpens(Of Kixtarter.InsertRegistryAccessForm)(
                 Sub(f)
