@@ -17,13 +17,12 @@ Friend Module UnsafeNativeMethods
     Friend Function SendMessageLong(ByVal hwnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
         Dim box As RichTextBox = TryCast(Control.FromHandle(hwnd), RichTextBox)
         If box Is Nothing Then Return 0
-        Dim lineCount As Integer = box.GetLineFromCharIndex(box.TextLength) + 1
         Select Case wMsg
             Case EM_GETLINECOUNT
-                Return lineCount
+                Return box.GetLineFromCharIndex(box.TextLength) + 1
             Case EM_LINEINDEX
                 If wParam = -1 Then wParam = box.GetLineFromCharIndex(box.SelectionStart)
-                If wParam < 0 OrElse wParam >= lineCount Then Return -1
+                If wParam < 0 OrElse wParam > box.GetLineFromCharIndex(box.TextLength) Then Return -1
                 Return box.GetFirstCharIndexFromLine(wParam)
             Case EM_LINEFROMCHAR
                 If wParam = -1 Then wParam = box.SelectionStart
