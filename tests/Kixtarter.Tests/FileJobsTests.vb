@@ -48,7 +48,6 @@ Public Class FileJobsTests
     <Fact>
     Public Sub NewScriptWizardInsertsHeaderAndNamesTheScript()
         With Kixtarter.My.MySettings.Default
-            .NewScriptSkipWizard = False
             .NewScriptUseAuthor = False
             .NewScriptExplicit = True
             .NewScriptBreak = True
@@ -62,6 +61,7 @@ Public Class FileJobsTests
             .NewScriptWrapAtEOL = False
         End With
         Dim form = StartMainForm()
+        Kixtarter.My.MySettings.Default.NewScriptSkipWizard = False
         Try
             WhenDialogOpens(Sub(f)
                                 Dim wizard = CType(f, Kixtarter.NewScriptWizardForm)
@@ -85,7 +85,6 @@ Public Class FileJobsTests
             Assert.Equal("logon.kix", Kixtarter.GeneralFunctionsModule.CurrentFileString)
             Assert.True(form.ScriptRichTextBox.Enabled)
         Finally
-            Kixtarter.My.MySettings.Default.NewScriptSkipWizard = True
             CloseMainForm(form)
         End Try
     End Sub
@@ -134,7 +133,6 @@ Public Class FileJobsTests
             Assert.Equal("", form.ScriptRichTextBox.Text)
             Assert.True(form.ScriptRichTextBox.Enabled)
         Finally
-            Kixtarter.My.MySettings.Default.NewScriptSkipWizard = True
             CloseMainForm(form)
         End Try
     End Sub

@@ -15,6 +15,7 @@ Friend Module MainFormHost
             .Version = Kixtarter.My.Application.Info.Version.Major & ".0" & Kixtarter.My.Application.Info.Version.Minor
             .TimesProgramRun = 0
             .DebugLastTempFileName = ""
+            .NewScriptSkipWizard = True
         End With
         Dim form As Kixtarter.MainForm = Kixtarter.My.MyProject.Forms.MainForm
         form.Show()
@@ -32,7 +33,6 @@ Friend Module MainFormHost
 
     ''' <summary>Starts the window with a new script holding text, the wizard skipped.</summary>
     Friend Function StartWithScript(ByVal text As String) As Kixtarter.MainForm
-        Kixtarter.My.MySettings.Default.NewScriptSkipWizard = True
         Dim form = StartMainForm()
         form.NewToolStripMenuItem.PerformClick()
         form.ScriptRichTextBox.Text = text
