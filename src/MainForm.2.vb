@@ -425,7 +425,6 @@ PerformSettingsSave:
                 ScriptRichTextBox.SelectionStart = 0
                 ScriptRichTextBox.SelectionLength = 0
                 ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString(newKixtartScriptWizard.Header)
-                DocumentChangedBoolean = True
 
                 'finally see if we define the new file name or not
                 Select Case newKixtartScriptWizard.ScriptName
@@ -455,6 +454,10 @@ PerformSettingsSave:
                         EnableTextBox(CurrentFileString)
 
                 End Select
+
+                'EnableTextBox starts a clean document, so the inserted header is marked after it
+                DocumentChangedBoolean = True
+                UpdateCaption()
 
             End If
 

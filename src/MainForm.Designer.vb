@@ -2345,6 +2345,11 @@ Partial Class MainForm
         '
         Me.FindToolStripTextBox.Name = "FindToolStripTextBox"
         Me.FindToolStripTextBox.Size = New System.Drawing.Size(120, 25)
+        ' Mono lays a ToolStripTextBox out as wide as its hosted TextBox, which it makes 1 px wide;
+        ' a minimum width on the hosted box keeps the width given here.
+        For Each box As System.Windows.Forms.ToolStripTextBox In {Me.GoToLineNumberToolStripTextBox, Me.FindToolStripTextBox}
+            box.TextBox.MinimumSize = New System.Drawing.Size(box.Width, 0)
+        Next
         '
         'StatusStriponFormMain
         '

@@ -4,7 +4,7 @@ Public Class RegistryBrowserForm
     Private isLoading As Boolean
 
 #Region "Public Properties"
-    Private mCancelClicked As Boolean
+    Private mCancelClicked As Boolean = True
     Public Property CancelClicked() As Boolean
         Get
             Return mCancelClicked

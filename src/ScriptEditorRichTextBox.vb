@@ -1,7 +1,14 @@
 ''' <summary>
-''' The editor's rich text box. On Windows, Find selects the text it finds, and the find, replace,
-''' quick-find and go-to code reads that selection; Mono's Find only returns the position, so
-''' this one selects the match as well.
+''' The editor's rich text box. It bridges where Mono's RichTextBox differs from Windows' and the
+''' program reads the Windows behaviour:
+''' - Find selects the text it finds on Windows, and the find, replace, quick-find and go-to code
+'''   reads that selection; Mono's Find only returns the position, so this one selects the match.
+''' - SelectionLength counts each line break once on Windows; Mono counts it twice, so the
+'''   indent, outdent and comment commands took the line after a selection too.
+''' - Windows types a Tab after KeyPress, which the editor's KeyPress handler can cancel; Mono
+'''   types it while handling KeyDown, so KeyPress is asked then.
+''' - SaveFile as plain text writes the text's own lines on Windows; with word wrap on, Mono
+'''   writes each wrapped screen row as a line.
 ''' </summary>
 Public Class ScriptEditorRichTextBox
     Inherits RichTextBox
@@ -15,5 +22,33 @@ Public Class ScriptEditorRichTextBox
         If found <> -1 Then [Select](found, str.Length)
         Return found
     End Function
+
+    Public Overrides Property SelectionLength() As Integer
+        Get
+            Return SelectedText.Length
+        End Get
+        Set(ByVal value As Integer)
+            MyBase.SelectionLength = value
+        End Set
+    End Property
+
+    Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+        MyBase.OnKeyDown(e)
+        If e.KeyCode = Keys.Tab AndAlso Not e.Handled Then
+            Dim press As New KeyPressEventArgs(ControlChars.Tab)
+            OnKeyPress(press)
+            e.Handled = press.Handled
+        End If
+    End Sub
+
+    Public Overloads Sub SaveFile(ByVal path As String, ByVal fileType As RichTextBoxStreamType)
+        Dim wrap As Boolean = WordWrap
+        WordWrap = wrap And fileType <> RichTextBoxStreamType.PlainText
+        Try
+            MyBase.SaveFile(path, fileType)
+        Finally
+            WordWrap = wrap
+        End Try
+    End Sub
 
 End Class

@@ -84,6 +84,8 @@ Public Class FileJobsTests
             Assert.Contains("BREAK ON", lines, StringComparer.OrdinalIgnoreCase)
             Assert.Equal("logon.kix", Kixtarter.GeneralFunctionsModule.CurrentFileString)
             Assert.True(form.ScriptRichTextBox.Enabled)
+            ' the new script is unsaved, so it is marked changed
+            Assert.EndsWith("logon.kix*", form.Text)
         Finally
             CloseMainForm(form)
         End Try
@@ -364,12 +366,15 @@ Public Class FileJobsTests
         Dim form = StartMainForm()
         Try
             OpenPath(form, file, "Existing")
-            form.ScriptRichTextBox.Text = "new text"
+            ' a line longer than the window, word wrap on: saved as the one line it is
+            Dim text = "new " & String.Join(" ", Enumerable.Repeat("text", 100))
+            If Not form.WordWrapToolStripMenuItem.Checked Then form.WordWrapToolStripMenuItem.PerformClick()
+            form.ScriptRichTextBox.Text = text
             form.ScriptRichTextBox.SelectionStart = 8
             form.Backup()
             Assert.EndsWith("save.kix*", form.Text)
             form.SaveToolStripMenuItem.PerformClick()
-            Assert.Equal("new text", System.IO.File.ReadAllText(file))
+            Assert.Equal(text, System.IO.File.ReadAllText(file))
             Assert.EndsWith("save.kix", form.Text)
 
             ' A new script goes to Save As; cancelling writes nothing.

@@ -144,6 +144,7 @@ Public Class MainWindowTests
     Public Sub QuickFindMovesToEachMatchThenTurnsPink()
         Dim form = StartWithScript("ab ab")
         Try
+            Assert.Equal(120, form.FindToolStripTextBox.TextBox.Width)
             form.FindToolStripTextBox.Text = "ab"
             CallPrivate(form, "FindToolStripTextBox_KeyDown", form.FindToolStripTextBox, New KeyEventArgs(Keys.Enter))
             Assert.Equal(0, form.ScriptRichTextBox.SelectionStart)
@@ -182,12 +183,17 @@ Public Class MainWindowTests
     Public Sub IndentAndOutdentTheSelectedLines()
         Dim form = StartWithScript("a" & vbLf & "b" & vbLf & "c")
         Try
-            form.ScriptRichTextBox.Select(0, 3)
-            form.IndentToolStripMenuItem.PerformClick()
-            Assert.Equal(vbTab & "a" & vbLf & vbTab & "b" & vbLf & "c", form.ScriptRichTextBox.Text)
+            ' Tab on a selection indents its lines and types no tab of its own
+            form.ScriptRichTextBox.Select(2, 2)
+            CallPrivate(form.ScriptRichTextBox, "WndProc", Message.Create(form.ScriptRichTextBox.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero))
+            Assert.Equal("a" & vbLf & vbTab & "b" & vbLf & "c", form.ScriptRichTextBox.Text)
+            ' from the start of line 1 to the start of line 3: lines 1 and 2
             form.ScriptRichTextBox.Select(0, 5)
+            form.IndentToolStripMenuItem.PerformClick()
+            Assert.Equal(vbTab & "a" & vbLf & vbTab & vbTab & "b" & vbLf & "c", form.ScriptRichTextBox.Text)
+            form.ScriptRichTextBox.Select(0, 7)
             form.OutdentToolStripMenuItem.PerformClick()
-            Assert.Equal("a" & vbLf & "b" & vbLf & "c", form.ScriptRichTextBox.Text)
+            Assert.Equal("a" & vbLf & vbTab & "b" & vbLf & "c", form.ScriptRichTextBox.Text)
         Finally
             CloseMainForm(form)
         End Try
@@ -195,14 +201,14 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub CommentAndUncommentTheSelectedLines()
-        Dim form = StartWithScript("a" & vbLf & "  b")
+        Dim form = StartWithScript("a" & vbLf & "  b" & vbLf & "c")
         Try
-            form.ScriptRichTextBox.Select(0, 5)
+            form.ScriptRichTextBox.Select(0, 6)
             form.CommentToolStripMenuItem.PerformClick()
-            Assert.Equal(";a" & vbLf & ";  b", form.ScriptRichTextBox.Text)
-            form.ScriptRichTextBox.Select(0, 7)
+            Assert.Equal(";a" & vbLf & ";  b" & vbLf & "c", form.ScriptRichTextBox.Text)
+            form.ScriptRichTextBox.Select(0, 8)
             form.UncommentToolStripMenuItem.PerformClick()
-            Assert.Equal("a" & vbLf & "  b", form.ScriptRichTextBox.Text)
+            Assert.Equal("a" & vbLf & "  b" & vbLf & "c", form.ScriptRichTextBox.Text)
         Finally
             CloseMainForm(form)
         End Try

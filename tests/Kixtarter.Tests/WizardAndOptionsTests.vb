@@ -264,12 +264,18 @@ Public Class WizardAndOptionsTests
         Dim form = StartWithScript("")
         Try
             Dim shownValue As String = Nothing
+            Dim keptKeyAndValue As String = Nothing
             WhenFormOpens(Of Kixtarter.InsertRegistryAccessForm)(
                 Sub(f)
                     ClickNext(f.cmdNext, 1)
                     f.rbReadaValue.Checked = True
                     ClickNext(f.cmdNext, 1)
                     f.rbHKEYCU.Checked = True
+                    f.txtValue.Text = "Typed"
+                    ' closed without a choice, the browser leaves the key and value as they were
+                    WhenFormOpens(Of Kixtarter.RegistryBrowserForm)(Sub(b) b.Close())
+                    f.btnBrowseRegistry.PerformClick()
+                    keptKeyAndValue = f.txtKeyName.Text & "|" & f.txtValue.Text
                     WhenFormOpens(Of Kixtarter.RegistryBrowserForm)(
                         Sub(b)
                             ' The browser picks its start hive when activated, which needs a window
@@ -288,6 +294,7 @@ Public Class WizardAndOptionsTests
                     f.cmdFinish.PerformClick()
                 End Sub)
             form.RegistryAccessToolStripMenuItem.PerformClick()
+            Assert.Equal("HKEY_CURRENT_USER\|Typed", keptKeyAndValue)
             Assert.Equal("hello", shownValue)
             Assert.Equal("$Greet=READVALUE(""HKEY_CURRENT_USER\Software\WizardTest"",""Greeting"")" & vbLf &
                          "If @ERROR = 0" & vbLf & vbTab & "? ""Result of registry read: ""+ $Greet" & vbLf & "Endif",
