@@ -414,6 +414,15 @@ Partial Public Class MainForm
         'Calculate the number of lines per page
         numLines = ev.MarginBounds.Height / NormalRichTextFont.GetHeight(ev.Graphics)
 
+        ' Mono's libgdiplus draws text on a printer page in points while the page is laid out in
+        ' hundredths of an inch, so each line would land 100/72 too far and too large and the last
+        ' lines of a page would fall off the paper; Windows draws it in the page's unit. Mono hands
+        ' each page the same Graphics, so the scale is set anew rather than multiplied.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            ev.Graphics.ResetTransform()
+            ev.Graphics.ScaleTransform(0.72F, 0.72F)
+        End If
+
         'Loop through and print each and every line until the end of the page
         While lngLine < numLines
             ' Each page continues reading StreamToPrint where the previous page stopped. The

@@ -43,6 +43,8 @@ Public Class PrintTests
                 reader.Pages.Add(New List(Of String))
                 Dim e As New PrintPageEventArgs(g, margins, New Rectangle(0, 0, 850, 1100), Nothing)
                 printPage.Invoke(form, New Object() {Nothing, e})
+                ' Mono draws printed text in points: each page, given the same Graphics, is scaled to 72/100 once
+                Assert.Equal(0.72, g.Transform.Elements(0), 3)
                 morePages = e.HasMorePages
                 Assert.True(reader.Pages.Count < 20, "printing does not stop")
             End While
