@@ -82,9 +82,9 @@ Public Class NewScriptWizardForm
         End If
         ' Each line break in the description becomes a new comment line. ";" plus 17 spaces is 18
         ' characters, the same width as ";  Description:   ", so continuation lines line up under
-        ' the first line. Mono's text box breaks lines with LF where Windows gives CRLF, so both
-        ' are continued this way.
-        strScriptDescription = Replace(Replace(txtDescription.Text, vbCrLf, vbLf), vbLf, vbCrLf + ";                 ")
+        ' the first line. Mono's TextBox ends typed lines with LF alone; Lines splits them there as on
+        ' Windows, as in InsertScriptHeaderForm.
+        strScriptDescription = Replace(Join(txtDescription.Lines, vbCrLf), vbCrLf, vbCrLf + ";                 ")
         Header = ";*************************************************************************"
         Header = Header + vbCrLf + ";  Script Name:   " & txtScriptName.Text
         Header = Header + vbCrLf + ";  Author:        " & txtAuthor.Text
