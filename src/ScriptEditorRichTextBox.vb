@@ -5,8 +5,11 @@
 '''   reads that selection; Mono's Find only returns the position, so this one selects the match.
 ''' - SelectionLength counts each line break once on Windows; Mono counts it twice, so the
 '''   indent, outdent and comment commands took the line after a selection too.
+''' - Setting SelectionStart keeps the current selection's length on Windows; Mono applies the
+'''   length of the last selection made in code, even after the caret has moved, so a go-to
+'''   selected text that the next key replaced.
 ''' - Windows types a Tab after KeyPress, which the editor's KeyPress handler can cancel; Mono
-'''   types it while handling KeyDown, so KeyPress is asked then.
+'''   types it while handling KeyDown, so KeyPress is asked then, under Mono only.
 ''' - SaveFile as plain text writes the text's own lines on Windows; with word wrap on, Mono
 '''   writes each wrapped screen row as a line.
 ''' </summary>
@@ -32,9 +35,18 @@ Public Class ScriptEditorRichTextBox
         End Set
     End Property
 
+    Public Shadows Property SelectionStart() As Integer
+        Get
+            Return MyBase.SelectionStart
+        End Get
+        Set(ByVal value As Integer)
+            [Select](value, SelectionLength)
+        End Set
+    End Property
+
     Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
         MyBase.OnKeyDown(e)
-        If e.KeyCode = Keys.Tab AndAlso Not e.Handled Then
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso e.KeyCode = Keys.Tab AndAlso Not e.Handled Then
             Dim press As New KeyPressEventArgs(ControlChars.Tab)
             OnKeyPress(press)
             e.Handled = press.Handled

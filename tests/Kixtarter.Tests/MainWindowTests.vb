@@ -174,6 +174,18 @@ Public Class MainWindowTests
             form.GoToLineNumberToolStripTextBox.Text = "2"
             CallPrivate(form, "GoToLineNumberToolStripTextBox_KeyDown", form.GoToLineNumberToolStripTextBox, New KeyEventArgs(Keys.Enter))
             Assert.Equal(2, form.ScriptRichTextBox.SelectionStart)
+
+            ' after a find and a click past the text, the box's go-to selects nothing: a typed key replaces no text
+            form.FindToolStripTextBox.Text = "ccc"
+            CallPrivate(form, "FindToolStripTextBox_KeyDown", form.FindToolStripTextBox, New KeyEventArgs(Keys.Enter))
+            CallPrivate(form.ScriptRichTextBox, "WndProc", Message.Create(form.ScriptRichTextBox.Handle, &H201, New IntPtr(1), New IntPtr(200 * 65536 + 200)))
+            CallPrivate(form.ScriptRichTextBox, "WndProc", Message.Create(form.ScriptRichTextBox.Handle, &H202, IntPtr.Zero, New IntPtr(200 * 65536 + 200)))
+            Assert.Equal("", form.ScriptRichTextBox.SelectedText)
+            CallPrivate(form, "GoToLineNumberToolStripTextBox_KeyDown", form.GoToLineNumberToolStripTextBox, New KeyEventArgs(Keys.Enter))
+            Assert.Equal(2, form.ScriptRichTextBox.SelectionStart)
+            CallPrivate(form.ScriptRichTextBox, "WndProc", Message.Create(form.ScriptRichTextBox.Handle, &H100, New IntPtr(Keys.Y), IntPtr.Zero))
+            CallPrivate(form.ScriptRichTextBox, "WndProc", Message.Create(form.ScriptRichTextBox.Handle, &H102, New IntPtr(AscW("Y"c)), IntPtr.Zero))
+            Assert.Equal("a" & vbLf & "Ybb" & vbLf & "ccc" & vbLf, form.ScriptRichTextBox.Text)
         Finally
             CloseMainForm(form)
         End Try
