@@ -28,9 +28,9 @@ Public Class FindDialogForm
         If optUp.Checked Then
             'Search toward beginning of document
             sStartPos = 0
-            ' Up searches from 0 to one past the selection start, e.g. selection at 10 gives the
-            ' range 0..11.
-            sEndPos = MainForm.ScriptRichTextBox.SelectionStart + 1
+            ' Up searches from 0 to the selection start, e.g. selection at 10 gives the range
+            ' 0..10, so the current match is not found again.
+            sEndPos = MainForm.ScriptRichTextBox.SelectionStart
         Else
             'Search toward end of document
             sStartPos = MainForm.ScriptRichTextBox.SelectionStart + MainForm.ScriptRichTextBox.SelectionLength
@@ -75,6 +75,7 @@ Public Class FindDialogForm
         Dim sStartPos As Integer
         Dim sFindOptions As Integer
         Dim sResults As Integer
+        Dim sEndPos As Integer
 
         ' Makes Activated lay the dialog out with the replace panel shown.
         IsReplaceBoolean = True
@@ -105,18 +106,19 @@ Public Class FindDialogForm
             If optUp.Checked Then
                 'Search toward beginning of document
                 sStartPos = 0
+                sEndPos = MainForm.ScriptRichTextBox.SelectionStart
             Else
                 'Search toward end of document
                 sStartPos = MainForm.ScriptRichTextBox.SelectionStart + MainForm.ScriptRichTextBox.SelectionLength
                 If sStartPos < 0 Then
                     sStartPos = 0
                 End If
+                sEndPos = (-1)
             End If
             'Replace selected text if there is some
             With MainForm.ScriptRichTextBox
-                ' Plain "=" is a binary, case-sensitive compare, so the selection must equal the
-                ' find text exactly, whatever Match Case says.
-                If .SelectedText = txtFindMulti.Text Then
+                ' The selection must equal the find text, ignoring case unless Match Case is set.
+                If StrComp(.SelectedText, txtFindMulti.Text, If(chkMatchCase.Checked, CompareMethod.Binary, CompareMethod.Text)) = 0 Then
                     'Replace the selected text
                     InsertTextString = txtReplaceMulti.Text
                     IsProcessingTextBoolean = True
@@ -129,17 +131,17 @@ Public Class FindDialogForm
                     MainForm.UpdateCaption()
                     'Find next matching word
                     If optUp.Checked Then
-                        sStartPos = .SelectionStart - .SelectionLength
+                        sEndPos = .SelectionStart - Len(InsertTextString)
                     Else
                         sStartPos = .SelectionStart + .SelectionLength
                     End If
-                    ' This search always runs to the end of the text with the same options, and it
-                    ' selects the next match for the next click.
-                    sResults = .Find(txtFindMulti.Text, sStartPos, (-1), CType(sFindOptions, System.Windows.Forms.RichTextBoxFinds))
+                    ' This search runs up to the replaced text or on to the end of the text with the
+                    ' same options, and it selects the next match for the next click.
+                    sResults = .Find(txtFindMulti.Text, sStartPos, sEndPos, CType(sFindOptions, System.Windows.Forms.RichTextBoxFinds))
                 Else
                     ' The selection is not a match, so this click only selects the next match;
                     ' nothing is replaced yet.
-                    sResults = .Find(txtFindMulti.Text, sStartPos, (-1), CType(sFindOptions, System.Windows.Forms.RichTextBoxFinds))
+                    sResults = .Find(txtFindMulti.Text, sStartPos, sEndPos, CType(sFindOptions, System.Windows.Forms.RichTextBoxFinds))
                     If sResults = (-1) Then
                         MsgBox("The search text (" & txtFindMulti.Text & ") was not found!  No replacements were made.", MsgBoxStyle.Information, Reflection.Assembly.GetExecutingAssembly.GetName.Name)
                         cmdFind.Text = "&Find"
@@ -196,13 +198,13 @@ Public Class FindDialogForm
                     End If
                     sStartPos = 0
                     sEndPos = MainForm.ScriptRichTextBox.SelectionStart
-                    ' Keeps the range 0..end at least one character long.
+                    ' Nothing is left before text replaced at the start of the script.
                     If sEndPos < 1 Then
-                        sEndPos = 1
+                        Exit Do
                     End If
                 Else
                     'Search toward end of document
-                    sStartPos = .SelectionStart + 1
+                    sStartPos = .SelectionStart
                     ' Find rejects a start beyond the text length.
                     If sStartPos > Len(.Text) Then
                         sStartPos = Len(.Text)

@@ -74,7 +74,7 @@ Public Class GoToForm
         End If
 
         'set maximum line number
-        ToolTip1.SetToolTip(txtLineNumber, "Enter the line number to jump to (from 1 to " & UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, GetLineCountConstant, 0, 0) - 1 & ")")
+        ToolTip1.SetToolTip(txtLineNumber, "Enter the line number to jump to (from 1 to " & UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, GetLineCountConstant, 0, 0) & ")")
 
         'restore the selected text
         MainForm.ScriptRichTextBox.SelectionStart = oldstart
@@ -108,11 +108,11 @@ Public Class GoToForm
             'if this is the last line...
             If nextspace = 0 Then
                 'find next space
-                nextspace = InStr(found, MainForm.ScriptRichTextBox.Text, " ")
+                nextspace = InStr(found + 1, MainForm.ScriptRichTextBox.Text, " ")
                 'if no space found either...
                 If nextspace = 0 Then
-                    'find the last character in the file
-                    nextspace = Len(MainForm.ScriptRichTextBox.Text)
+                    'the label runs to the last character in the file
+                    nextspace = Len(MainForm.ScriptRichTextBox.Text) + 1
                 End If
             End If
 
@@ -139,14 +139,14 @@ Public Class GoToForm
         If optLine.Checked = True Then
             ' Val gives 0 for text that does not start with a number, so such input fails the
             ' range check and shows the message.
-            Dim linenum As Integer = Val(Trim(txtLineNumber.Text))
+            Dim linenum As Double = Val(Trim(txtLineNumber.Text))
 
             'make sure that linenum is numeric, if it is... then that's the line number to goto
             If IsNumeric(linenum) Then
-                If linenum >= 1 AndAlso linenum < UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, GetLineCountConstant, 0, 0) Then
+                If linenum >= 1 AndAlso linenum <= UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, GetLineCountConstant, 0, 0) Then
                     MainForm.ScriptRichTextBox.SelectionStart = UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, LineIndexConstant, Val(Trim(txtLineNumber.Text)) - 1, 0)
                 Else
-                    MsgBox("The line number must be a numeric number between 1 and " & UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, GetLineCountConstant, 0, 0) - 1, MsgBoxStyle.OkOnly, "Invalid Line Number")
+                    MsgBox("The line number must be a numeric number between 1 and " & UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, GetLineCountConstant, 0, 0), MsgBoxStyle.OkOnly, "Invalid Line Number")
                     Exit Sub
                 End If
             End If

@@ -143,10 +143,11 @@ Public Class InsertMessageBoxForm
 
         ' Example output: $MessageResponse=MESSAGEBOX("Hello","Title",36,0). Val reads only the
         ' leading number, so a blank or non-numeric timeout becomes 0, which means no timeout.
+        ' A KiXtart string cannot hold its own quote, so each one is joined in as CHR(34).
         TextToInsert = _
             strTextToInsert & "MESSAGEBOX(""" & _
-            Trim(txtMessage.Text) & """,""" & _
-            Trim(txtTitle.Text) & """," & _
+            Replace(Trim(txtMessage.Text), """", """+CHR(34)+""") & """,""" & _
+            Replace(Trim(txtTitle.Text), """", """+CHR(34)+""") & """," & _
             MessageBoxNumber & "," & _
             Val(Trim(txtTimeout.Text)) & ")"
 
@@ -382,6 +383,7 @@ Public Class InsertMessageBoxForm
             optThird.Enabled = True
         Else
             optThird.Enabled = False
+            If optThird.Checked = True Then optFirst.Checked = True
         End If
 
     End Sub

@@ -266,6 +266,7 @@ Public Class InsertRegistryAccessForm
                 pKeyValue.Visible = True
                 pFunction.Visible = False
                 pOptions.Visible = False
+                pWriteOptions.Visible = False
 
 
                 lblStep2.Font = New Font(lblStep2.Font, FontStyle.Bold)
@@ -305,6 +306,7 @@ Public Class InsertRegistryAccessForm
 
                 lblHeader.Text = "The wizard is now ready to insert your registry access code.  Press finish to insert."
                 pOptions.Visible = False
+                pWriteOptions.Visible = False
 
                 lblFinish.Font = New Font(lblFinish.Font, FontStyle.Bold)
                 sFinish.BackColor = Drawing.Color.Lime
@@ -379,6 +381,7 @@ Public Class InsertRegistryAccessForm
             Me.txtKeyName.Text = fRegBrowse.RegistryKeyText
             Me.txtValue.Text = fRegBrowse.RegistryValueText
         End If
+        fRegBrowse.Dispose()
         fRegBrowse = Nothing
     End Sub
 

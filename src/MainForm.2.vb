@@ -123,6 +123,12 @@ Partial Public Class MainForm
                 'perform the save
                 SaveToolStripButton_Click(Me, New EventArgs)
 
+                'a save that was cancelled or failed keeps the program open with the changes
+                If DocumentChangedBoolean = True Then
+                    e.Cancel = True
+                    Exit Sub
+                End If
+
                 'skip the rest
                 GoTo PerformSettingsSave
 
@@ -132,6 +138,10 @@ Partial Public Class MainForm
             Select Case MsgBox("You have made changes to the current document.  Would you like to save the document?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Information, "Save Changes?")
                 Case MsgBoxResult.Yes  'they want to save their work, so save the work, then skip the rest of program
                     SaveToolStripButton_Click(Me, New EventArgs)
+                    If DocumentChangedBoolean = True Then
+                        e.Cancel = True
+                        Exit Sub
+                    End If
                 Case MsgBoxResult.Cancel  'they really do not want to close
                     e.Cancel = True
                     Exit Sub
@@ -189,7 +199,7 @@ PerformSettingsSave:
         "sDecimal", varDefault).ToString()
 
         'get the version number pulled out of the project info settings
-        myVersionNumber = CStr(My.Application.Info.Version.Major) + sDecimal + IIf(My.Application.Info.Version.Minor < 9, "0" + My.Application.Info.Version.Minor.ToString, My.Application.Info.Version.Minor).ToString
+        myVersionNumber = CStr(My.Application.Info.Version.Major) + sDecimal + IIf(My.Application.Info.Version.Minor < 10, "0" + My.Application.Info.Version.Minor.ToString, My.Application.Info.Version.Minor).ToString
 
         'get the word wrap setting from the last close
         WordWrapToolStripMenuItem.Checked = My.Settings.GeneralWordWrap
@@ -439,7 +449,7 @@ PerformSettingsSave:
                         Dim fileExtensionString As String
 
                         'get the filename
-                        fileExtensionString = My.Computer.FileSystem.GetFileInfo(newKixtartScriptWizard.ScriptName).Extension
+                        fileExtensionString = LCase(My.Computer.FileSystem.GetFileInfo(newKixtartScriptWizard.ScriptName).Extension)
 
                         'make sure the filename that is typed in has the right extension, and if not set it
                         If fileExtensionString = ".scr" Or fileExtensionString = ".kix" Or fileExtensionString = ".udf" Or fileExtensionString = ".kxs" Or fileExtensionString = ".txt" Or fileExtensionString = ".kxf" Then

@@ -110,7 +110,7 @@ Partial Public Class MainForm
 
         End With
 
-        HighlightTheCurrentLineinRTB(startLine, i + startLine)
+        HighlightTheCurrentLineinRTB(startLine, curLine)
         UpdateCursorInformation()
 
         LockWindow(False)

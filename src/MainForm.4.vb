@@ -623,6 +623,7 @@ Partial Public Class MainForm
             Backup()
         End If
 
+        tInsertMessageBox.Dispose()
         tInsertMessageBox = Nothing
     End Sub
 
@@ -643,6 +644,7 @@ Partial Public Class MainForm
             Backup()
         End If
 
+        tInsertDriveMapping.Dispose()
         tInsertDriveMapping = Nothing
     End Sub
 
@@ -662,6 +664,7 @@ Partial Public Class MainForm
             Backup()
         End If
 
+        tInsertLogonDialog.Dispose()
         tInsertLogonDialog = Nothing
     End Sub
 

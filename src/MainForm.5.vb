@@ -60,7 +60,7 @@ Partial Public Class MainForm
         End If
         'Remember current filename, path, and extension
         sFileName = .FileName
-        LastOpenedFilePathString = My.Computer.FileSystem.GetDirectoryInfo(.FileName).Name
+        LastOpenedFilePathString = My.Computer.FileSystem.GetParentPath(.FileName)
         ' The extension is kept with its leading dot, as in ".kix".
         LastOpenedFileExtensionString = My.Computer.FileSystem.GetFileInfo(.FileName).Extension
       Else
@@ -72,6 +72,7 @@ Partial Public Class MainForm
     Dim TextFromFileForm As New InsertTextFromFileForm
     Dim sr As New StreamReader(sFileName)
     TextFromFileForm.TextToInsert = sr.ReadToEnd()
+    sr.Close()
     TextFromFileForm.ShowDialog(Me)
     If (TextFromFileForm.CancelClicked = False) Then
       ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString(TextFromFileForm.TextToInsert)
@@ -377,7 +378,7 @@ Partial Public Class MainForm
     'Determine if the user clicked the Right mouse button
     If e.Button = Windows.Forms.MouseButtons.Right Then
       ' Opens the menu 10 pixels left of and 5 pixels above the click point.
-      ContextMenuStripForRichTextBox.Show(Me, New Point(e.X - 10, e.Y - 5))
+      ContextMenuStripForRichTextBox.Show(ScriptRichTextBox, New Point(e.X - 10, e.Y - 5))
     End If
     'Determine if the user clicked a default mouse button.
     If e.Button = Windows.Forms.MouseButtons.Left Then
@@ -483,12 +484,12 @@ Partial Public Class MainForm
   Private Sub GoToLineNumberToolStripTextBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GoToLineNumberToolStripTextBox.KeyDown
     'Check if Enter pressed
     If e.KeyCode = Keys.Enter Then
-      ' Val turns non-numeric text into 0.
-      Dim LineNumberToGoToInt As Integer = CInt(Val(Trim(GoToLineNumberToolStripTextBox.Text)))
+      ' Val turns non-numeric text into 0; a Double holds any number typed without overflowing.
+      Dim LineNumberToGoToInt As Double = Val(Trim(GoToLineNumberToolStripTextBox.Text))
       'Check if a numeric value is typed in
       If IsNumeric(LineNumberToGoToInt) Then
         'Check if entered line number is within range
-        If LineNumberToGoToInt < UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0) Then
+        If LineNumberToGoToInt >= 1 AndAlso LineNumberToGoToInt <= UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0) Then
           'If so, go place the cursor on the selected line
           ScriptRichTextBox.SelectionStart = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEINDEX, CInt(Val(Trim(GoToLineNumberToolStripTextBox.Text)) - 1), 0)
           IgnoreKeyOnGoToBoolean = True
@@ -497,7 +498,7 @@ Partial Public Class MainForm
           ScriptRichTextBox.Focus()
         Else
           'Otherwise, post an invalid line number message
-          MsgBox("The line number must be a numeric number between 1 and " & UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0) - 1, MsgBoxStyle.OkOnly, "Invalid Line Number")
+          MsgBox("The line number must be a numeric number between 1 and " & UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0), MsgBoxStyle.OkOnly, "Invalid Line Number")
           GoToLineNumberToolStripTextBox.BackColor = System.Drawing.Color.Pink
           Exit Sub
         End If

@@ -579,7 +579,7 @@ Partial Public Class MainForm
         LineColumnToolStripLabel.Text = "Ln " & CurrentLineNumberInteger & ", Col " & ScriptRichTextBox.SelectionStart + 1 - UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, 187, CurrentLineNumberInteger - 1, 0)
 
         'Update tooltip on the "Go To" toolstrip
-        GoToLineNumberToolStripTextBox.ToolTipText = "Enter the line number to jump to (from 1 to " & UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, 186, 0, 0) - 1 & ")"
+        GoToLineNumberToolStripTextBox.ToolTipText = "Enter the line number to jump to (from 1 to " & UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, 186, 0, 0) & ")"
     End Sub
 
     ''' <summary>
@@ -628,7 +628,7 @@ Partial Public Class MainForm
                 SaveFileDialogFilenameString = .FileName
 
                 'Updating the last path and type open from information
-                LastOpenedFilePathString = My.Computer.FileSystem.GetDirectoryInfo(.FileName).Name
+                LastOpenedFilePathString = My.Computer.FileSystem.GetParentPath(.FileName)
                 LastOpenedFileExtensionString = My.Computer.FileSystem.GetFileInfo(.FileName).Extension
 
             End With

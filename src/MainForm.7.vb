@@ -10,17 +10,20 @@ Partial Public Class MainForm
 
     'Needed for the close on x event
     Private Function CloseFile() As Boolean
-        ' Returns False only when the user cancels. Every other path clears the editor and returns
-        ' True. With AutoSaveOnOpen set, changes are saved without asking.
+        ' Returns False when the user cancels, or when a save is cancelled or fails. Every other
+        ' path clears the editor and returns True. With AutoSaveOnOpen set, changes are saved
+        ' without asking.
         If DocumentChangedBoolean Then
             If My.Settings.AutoSaveOnOpen Then
                 SaveToolStripMenuItem_Click(Me, New System.EventArgs)
+                If DocumentChangedBoolean Then Return False
             Else
                 Select Case MsgBox("You have made changes to the current document.  Would you like to save the document?", CType(MsgBoxStyle.AbortRetryIgnore Or _
                                                                                                                                MsgBoxStyle.OkCancel Or _
                                                                                                                                MsgBoxStyle.Information, MsgBoxStyle), "Save Changes?")
                     Case MsgBoxResult.Yes
                         SaveToolStripMenuItem_Click(Me, New System.EventArgs)
+                        If DocumentChangedBoolean Then Return False
                     Case MsgBoxResult.Cancel
                         Return False
                 End Select

@@ -542,7 +542,7 @@ Public Class OptionsForm
             lblVersion.Text = Replace(vi.FileVersion, ", ", ".")
             If lblVersion.Text = "" Then
                 MsgBox("Warning: Version information could not be retrieved from the file you selected.  Please make sure you selected a valid KiXtart executable.", vbOKOnly + vbExclamation, "Version Missing.")
-            ElseIf Mid(lblVersion.Text, 1, 1) <> Mid(CStr(CompatibilityVersionInteger), 1, 1) Then
+            ElseIf Mid(lblVersion.Text, 1, 1) <> If(optVersion363.Checked, "3", "4") Then
                 MsgBox("Warning: The version of Kixtart you selected is different from the compatibility you set in the Settings screen.  Please verify the correct version of KiXtart is selected or that the settings are correct.", vbOKOnly + vbExclamation, "Version Mismatch")
             End If
         End If

@@ -87,8 +87,9 @@ Public Class RegistryBrowserForm
         ' at the top of the list.
 
         Select Case StartKey
-            ' Activated fires each time the dialog regains focus, so StartKey's hive is checked
-            ' again then. An unmatched StartKey leaves the current choice.
+            ' Activated fires each time the dialog regains focus, but StartKey is cleared below
+            ' after its hive is checked, so a hive chosen later stays. An unmatched StartKey
+            ' leaves the current choice.
             Case "HKLM"
                 rbHKEY_LOCAL_MACHINE.Checked = True
 
@@ -107,6 +108,7 @@ Public Class RegistryBrowserForm
                 rbHKEY_CURRENT_CONFIG.Checked = True
 
         End Select
+        StartKey = String.Empty
 
     End Sub
 
@@ -122,7 +124,9 @@ Public Class RegistryBrowserForm
             For Each subKey As String In key.GetSubKeyNames
                 Try
                     'Recursively call this same method
-                    Me.GetSubKeys(key.OpenSubKey(subKey, True), parentNode.Nodes)
+                    Using subRegistryKey As RegistryKey = key.OpenSubKey(subKey)
+                        Me.GetSubKeys(subRegistryKey, parentNode.Nodes)
+                    End Using
                 Catch ex As System.Security.SecurityException
                 End Try
             Next
@@ -194,8 +198,10 @@ Public Class RegistryBrowserForm
 
         Try
             ' Everything after the first backslash is the path relative to the hive:
-            ' "HKEY_CURRENT_USER\Software\X" opens "Software\X".
-            arrayOfStrings = openKey.OpenSubKey(Mid(nodeText, 1 + InStr(nodeText, "\"))).GetValueNames()
+            ' "HKEY_CURRENT_USER\Software\X" opens "Software\X", and the hive's own node opens "".
+            Using valuesKey As RegistryKey = openKey.OpenSubKey(Mid(nodeText, 1 + InStr(nodeText & "\", "\")))
+                arrayOfStrings = valuesKey.GetValueNames()
+            End Using
             Array.Sort(arrayOfStrings)
 
             If arrayOfStrings.Length > 0 Then
@@ -216,7 +222,7 @@ Public Class RegistryBrowserForm
 
                     ' This open sits outside the inner Try. If it fails, the outer Catch appends
                     ' "Error accessing key" below the rows already added.
-                    currKey = openKey.OpenSubKey(Mid(nodeText, 1 + InStr(nodeText, "\")), True)
+                    currKey = openKey.OpenSubKey(Mid(nodeText, 1 + InStr(nodeText & "\", "\")))
 
                     Try
                         ' GetValue returns an Object that is converted to String here. A DWORD of

@@ -47,6 +47,17 @@ Public Class MainWindowTests
             Assert.Equal("Save Changes?", seen)
             Assert.Equal("abc", form.ScriptRichTextBox.Text)
 
+            ' Yes, then cancelling Save As, keeps the script, on Close and on closing the window
+            For Each closeWindow In {False, True}
+                WhenDialogOpens(Sub(f)
+                                    WhenFormOpens(Function(d) d.Text = "Save Script File As", Sub(d) d.CancelButton.PerformClick())
+                                    f.DialogResult = DialogResult.Yes
+                                End Sub)
+                If closeWindow Then form.Close() Else form.CloseToolStripMenuItem.PerformClick()
+                Assert.Equal("abc", form.ScriptRichTextBox.Text)
+            Next
+            Assert.False(form.IsDisposed)
+
             WhenDialogOpens(Sub(f) f.DialogResult = DialogResult.No)
             form.CloseToolStripMenuItem.PerformClick()
             Assert.False(form.ScriptRichTextBox.Enabled)
@@ -141,6 +152,45 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub FindAndReplaceKeepToTheDirectionAndTheCaseOption()
+        Dim form = StartWithScript("xx Xx")
+        Dim dialog As Kixtarter.FindDialogForm = Nothing
+        Try
+            form.FindToolStripMenuItem.PerformClick()
+            dialog = Kixtarter.My.MyProject.Forms.FindDialogForm
+            dialog.txtFindMulti.Text = "x"
+            dialog.cmdReplace.PerformClick()
+            dialog.txtReplaceMulti.Text = "y"
+            ' up from the end, Find Next moves to the match before, whatever its case
+            dialog.optUp.Checked = True
+            form.ScriptRichTextBox.Select(5, 0)
+            dialog.cmdFind.PerformClick()
+            dialog.cmdFind.PerformClick()
+            Assert.Equal(3, form.ScriptRichTextBox.SelectionStart)
+            ' Replace takes the "X" with Match Case off, then selects the match before it
+            dialog.cmdReplace.PerformClick()
+            Assert.Equal("xx yx", form.ScriptRichTextBox.Text)
+            Assert.Equal(1, form.ScriptRichTextBox.SelectionStart)
+            ' Replace All up stops at the start, though the replacement begins with the find text
+            dialog.txtReplaceMulti.Text = "xz"
+            WhenDialogOpens(Sub(f) f.Close())
+            dialog.cmdReplaceAll.PerformClick()
+            Assert.Equal("xzx yx", form.ScriptRichTextBox.Text)
+            ' Replace All down takes adjacent matches too
+            form.ScriptRichTextBox.Text = "xxx"
+            form.ScriptRichTextBox.Select(0, 0)
+            dialog.optDown.Checked = True
+            dialog.txtReplaceMulti.Text = "y"
+            WhenDialogOpens(Sub(f) f.Close())
+            dialog.cmdReplaceAll.PerformClick()
+            Assert.Equal("yyy", form.ScriptRichTextBox.Text)
+        Finally
+            If dialog IsNot Nothing Then dialog.Close()
+            CloseMainForm(form)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub QuickFindMovesToEachMatchThenTurnsPink()
         Dim form = StartWithScript("ab ab")
         Try
@@ -171,6 +221,24 @@ Public Class MainWindowTests
             Assert.Equal(5, form.ScriptRichTextBox.SelectionStart)
             Assert.Equal("Ln 3, Col 1", form.LineColumnToolStripLabel.Text)
 
+            ' a number too large for a line, in the dialog, and 0 in the box, are refused
+            Dim refused As Integer = 0
+            Dim countRefusal As Action(Of Form) = Sub(m)
+                                                      refused += 1
+                                                      m.Close()
+                                                  End Sub
+            WhenDialogOpens(Sub(f)
+                                WhenFormOpens(Function(m) m.Text = "Invalid Line Number", countRefusal)
+                                DirectCast(f, Kixtarter.GoToForm).txtLineNumber.Text = "99999999999"
+                                DirectCast(f, Kixtarter.GoToForm).cmdGo.PerformClick()
+                            End Sub)
+            form.GoToToolStripMenuItem.PerformClick()
+            WhenFormOpens(Function(m) m.Text = "Invalid Line Number", countRefusal)
+            form.GoToLineNumberToolStripTextBox.Text = "0"
+            CallPrivate(form, "GoToLineNumberToolStripTextBox_KeyDown", form.GoToLineNumberToolStripTextBox, New KeyEventArgs(Keys.Enter))
+            Assert.Equal(2, refused)
+            Assert.Equal(5, form.ScriptRichTextBox.SelectionStart)
+
             form.GoToLineNumberToolStripTextBox.Text = "2"
             CallPrivate(form, "GoToLineNumberToolStripTextBox_KeyDown", form.GoToLineNumberToolStripTextBox, New KeyEventArgs(Keys.Enter))
             Assert.Equal(2, form.ScriptRichTextBox.SelectionStart)
@@ -186,6 +254,24 @@ Public Class MainWindowTests
             CallPrivate(form.ScriptRichTextBox, "WndProc", Message.Create(form.ScriptRichTextBox.Handle, &H100, New IntPtr(Keys.Y), IntPtr.Zero))
             CallPrivate(form.ScriptRichTextBox, "WndProc", Message.Create(form.ScriptRichTextBox.Handle, &H102, New IntPtr(AscW("Y"c)), IntPtr.Zero))
             Assert.Equal("a" & vbLf & "Ybb" & vbLf & "ccc" & vbLf, form.ScriptRichTextBox.Text)
+
+            ' an indented label that ends the script is listed whole, and the dialog goes to it
+            form.ScriptRichTextBox.Text = "a = 1" & vbLf & " :done"
+            form.ManualRecolorToolStripMenuItem.PerformClick()
+            Dim labels As String() = Nothing
+            WhenDialogOpens(Sub(f)
+                                Dim dialog = DirectCast(f, Kixtarter.GoToForm)
+                                labels = dialog.cboLabelCombo.Items.Cast(Of String)().ToArray()
+                                dialog.optLabel.Checked = True
+                                dialog.cmdGo.PerformClick()
+                            End Sub)
+            form.GoToToolStripMenuItem.PerformClick()
+            Assert.Equal({"done"}, labels)
+            Assert.Equal(":done", form.ScriptRichTextBox.SelectedText)
+            ' the last line can be gone to, though no line break ends it
+            form.GoToLineNumberToolStripTextBox.Text = "2"
+            CallPrivate(form, "GoToLineNumberToolStripTextBox_KeyDown", form.GoToLineNumberToolStripTextBox, New KeyEventArgs(Keys.Enter))
+            Assert.Equal(6, form.ScriptRichTextBox.SelectionStart)
         Finally
             CloseMainForm(form)
         End Try

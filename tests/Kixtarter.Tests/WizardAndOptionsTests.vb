@@ -41,6 +41,9 @@ Public Class WizardAndOptionsTests
             Next
             Assert.Equal("; sample" & vbLf & "$a = 1" & vbLf, preview)
             Assert.Equal("; sample" & vbLf & "$a = 1" & vbLf & "$a = 1", EditorText(form))
+            ' the file is let go once read
+            Using New FileStream(path, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            End Using
         Finally
             File.Delete(path)
             CloseMainForm(form)
@@ -60,7 +63,7 @@ Public Class WizardAndOptionsTests
                     ClickNext(f.cmdNext, 1)
                     f.optQuestion.Checked = True
                     ClickNext(f.cmdNext, 1)
-                    f.txtMessage.Text = "Save changes?"
+                    f.txtMessage.Text = "Save ""all"" changes?"
                     f.txtTitle.Text = "Question"
                     f.optSecond.Checked = True
                     f.chkSystemModal.Checked = True
@@ -69,7 +72,7 @@ Public Class WizardAndOptionsTests
                     f.cmdFinish.PerformClick()
                 End Sub)
             form.MessageBoxToolStripMenuItem.PerformClick()
-            Assert.Equal("$MessageResponse=MESSAGEBOX(""Save changes?"",""Question"",4387,5)", EditorText(form), ignoreCase:=True)
+            Assert.Equal("$MessageResponse=MESSAGEBOX(""Save ""+CHR(34)+""all""+CHR(34)+"" changes?"",""Question"",4387,5)", EditorText(form), ignoreCase:=True)
         Finally
             CloseMainForm(form)
         End Try
@@ -114,6 +117,7 @@ Public Class WizardAndOptionsTests
     Public Sub DriveMappingWizardInsertsTheUseLine()
         Dim form = StartWithScript("")
         Try
+            Dim masked As Boolean
             WhenFormOpens(Of Kixtarter.InsertDriveMappingForm)(
                 Sub(f)
                     ClickNext(f.cmdNext, 2)
@@ -122,10 +126,12 @@ Public Class WizardAndOptionsTests
                     f.chkConnectAsDifferentUser.Checked = True
                     f.txtUserName.Text = "bob"
                     f.txtPassword.Text = "pw1"
+                    masked = f.txtPassword.PasswordChar <> ControlChars.NullChar
                     f.cmdFinish.PerformClick()
                 End Sub)
             form.DriveMappingToolStripMenuItem.PerformClick()
             Assert.Equal("USE H: ""\\srv\home dirs"" /USER:bob /PASSWORD:pw1 /PERSISTENT", EditorText(form), ignoreCase:=True)
+            Assert.True(masked)
         Finally
             CloseMainForm(form)
         End Try
@@ -265,6 +271,7 @@ Public Class WizardAndOptionsTests
         Try
             Dim shownValue As String = Nothing
             Dim keptKeyAndValue As String = Nothing
+            Dim pickedHiveKept As Boolean
             WhenFormOpens(Of Kixtarter.InsertRegistryAccessForm)(
                 Sub(f)
                     ClickNext(f.cmdNext, 1)
@@ -279,7 +286,12 @@ Public Class WizardAndOptionsTests
                     WhenFormOpens(Of Kixtarter.RegistryBrowserForm)(
                         Sub(b)
                             ' The browser picks its start hive when activated, which needs a window
-                            ' manager; without one the user picks it.
+                            ' manager; without one the user picks it. A hive picked after that
+                            ' stays when the browser is activated again.
+                            CallPrivate(b, "frmMain_Activated", b, EventArgs.Empty)
+                            b.rbHKEY_USERS.Checked = True
+                            CallPrivate(b, "frmMain_Activated", b, EventArgs.Empty)
+                            pickedHiveKept = b.rbHKEY_USERS.Checked
                             b.rbHKEY_CURRENT_USER.Checked = True
                             Dim software = b.tvRegistryKeys.Nodes(0).Nodes.Cast(Of TreeNode)().First(Function(n) n.Text.Equals("Software", StringComparison.OrdinalIgnoreCase))
                             b.tvRegistryKeys.SelectedNode = software.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text.Equals("WizardTest", StringComparison.OrdinalIgnoreCase))
@@ -296,6 +308,7 @@ Public Class WizardAndOptionsTests
             form.RegistryAccessToolStripMenuItem.PerformClick()
             Assert.Equal("HKEY_CURRENT_USER\|Typed", keptKeyAndValue)
             Assert.Equal("hello", shownValue)
+            Assert.True(pickedHiveKept)
             Assert.Equal("$Greet=READVALUE(""HKEY_CURRENT_USER\Software\WizardTest"",""Greeting"")" & vbLf &
                          "If @ERROR = 0" & vbLf & vbTab & "? ""Result of registry read: ""+ $Greet" & vbLf & "Endif",
                          EditorText(form), ignoreCase:=True)
