@@ -146,6 +146,9 @@ Public Class RegistryBrowserForm
         For Each RegistryItem In tvRegistryKeys.Nodes
             tvRegistryKeys.Nodes.RemoveAt(RegistryItem.Index)
         Next
+        ' The values listed belong to a key of the old tree, so they go with it.
+        lvValues.Items.Clear()
+        btnSelectValue.Enabled = False
 
         lblKeys.Text = "Keys (Populating...please wait...)"
         ' Paints the "Populating" label now, because the recursive load below holds the UI thread

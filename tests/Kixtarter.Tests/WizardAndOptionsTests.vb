@@ -286,17 +286,20 @@ Public Class WizardAndOptionsTests
                     WhenFormOpens(Of Kixtarter.RegistryBrowserForm)(
                         Sub(b)
                             ' The browser picks its start hive when activated, which needs a window
-                            ' manager; without one the user picks it. A hive picked after that
-                            ' stays when the browser is activated again.
+                            ' manager; without one the user picks it.
+                            Dim showGreeting = Function()
+                                                   b.rbHKEY_CURRENT_USER.Checked = True
+                                                   Dim software = b.tvRegistryKeys.Nodes(0).Nodes.Cast(Of TreeNode)().First(Function(n) n.Text.Equals("Software", StringComparison.OrdinalIgnoreCase))
+                                                   b.tvRegistryKeys.SelectedNode = software.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text.Equals("WizardTest", StringComparison.OrdinalIgnoreCase))
+                                                   Return b.lvValues.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Greeting")
+                                               End Function
                             CallPrivate(b, "frmMain_Activated", b, EventArgs.Empty)
+                            shownValue = showGreeting().SubItems(1).Text
+                            ' another hive replaces the listed values and stays when the browser is activated again
                             b.rbHKEY_USERS.Checked = True
                             CallPrivate(b, "frmMain_Activated", b, EventArgs.Empty)
-                            pickedHiveKept = b.rbHKEY_USERS.Checked
-                            b.rbHKEY_CURRENT_USER.Checked = True
-                            Dim software = b.tvRegistryKeys.Nodes(0).Nodes.Cast(Of TreeNode)().First(Function(n) n.Text.Equals("Software", StringComparison.OrdinalIgnoreCase))
-                            b.tvRegistryKeys.SelectedNode = software.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text.Equals("WizardTest", StringComparison.OrdinalIgnoreCase))
-                            Dim item = b.lvValues.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Greeting")
-                            shownValue = item.SubItems(1).Text
+                            pickedHiveKept = b.rbHKEY_USERS.Checked AndAlso b.lvValues.Items.Count = 0
+                            Dim item = showGreeting()
                             item.Selected = True
                             b.btnSelectValue.PerformClick()
                         End Sub)
