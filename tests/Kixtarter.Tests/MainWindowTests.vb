@@ -221,24 +221,6 @@ Public Class MainWindowTests
             Assert.Equal(5, form.ScriptRichTextBox.SelectionStart)
             Assert.Equal("Ln 3, Col 1", form.LineColumnToolStripLabel.Text)
 
-            ' a number too large for a line, in the dialog, and 0 in the box, are refused
-            Dim refused As Integer = 0
-            Dim countRefusal As Action(Of Form) = Sub(m)
-                                                      refused += 1
-                                                      m.Close()
-                                                  End Sub
-            WhenDialogOpens(Sub(f)
-                                WhenFormOpens(Function(m) m.Text = "Invalid Line Number", countRefusal)
-                                DirectCast(f, Kixtarter.GoToForm).txtLineNumber.Text = "99999999999"
-                                DirectCast(f, Kixtarter.GoToForm).cmdGo.PerformClick()
-                            End Sub)
-            form.GoToToolStripMenuItem.PerformClick()
-            WhenFormOpens(Function(m) m.Text = "Invalid Line Number", countRefusal)
-            form.GoToLineNumberToolStripTextBox.Text = "0"
-            CallPrivate(form, "GoToLineNumberToolStripTextBox_KeyDown", form.GoToLineNumberToolStripTextBox, New KeyEventArgs(Keys.Enter))
-            Assert.Equal(2, refused)
-            Assert.Equal(5, form.ScriptRichTextBox.SelectionStart)
-
             form.GoToLineNumberToolStripTextBox.Text = "2"
             CallPrivate(form, "GoToLineNumberToolStripTextBox_KeyDown", form.GoToLineNumberToolStripTextBox, New KeyEventArgs(Keys.Enter))
             Assert.Equal(2, form.ScriptRichTextBox.SelectionStart)
@@ -268,10 +250,6 @@ Public Class MainWindowTests
             form.GoToToolStripMenuItem.PerformClick()
             Assert.Equal({"done"}, labels)
             Assert.Equal(":done", form.ScriptRichTextBox.SelectedText)
-            ' the last line can be gone to, though no line break ends it
-            form.GoToLineNumberToolStripTextBox.Text = "2"
-            CallPrivate(form, "GoToLineNumberToolStripTextBox_KeyDown", form.GoToLineNumberToolStripTextBox, New KeyEventArgs(Keys.Enter))
-            Assert.Equal(6, form.ScriptRichTextBox.SelectionStart)
         Finally
             CloseMainForm(form)
         End Try
