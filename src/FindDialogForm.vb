@@ -130,13 +130,12 @@ Public Class FindDialogForm
                     DocumentChangedBoolean = True
                     MainForm.UpdateCaption()
                     'Find next matching word
-                    If optUp.Checked Then
-                        sEndPos = .SelectionStart - Len(InsertTextString)
-                    Else
+                    If Not optUp.Checked Then
                         sStartPos = .SelectionStart + .SelectionLength
                     End If
-                    ' This search runs up to the replaced text or on to the end of the text with the
-                    ' same options, and it selects the next match for the next click.
+                    ' This search runs up to the replaced text, which starts at sEndPos as the match
+                    ' did, or on to the end of the text with the same options, and it selects the next
+                    ' match for the next click.
                     sResults = .Find(txtFindMulti.Text, sStartPos, sEndPos, CType(sFindOptions, System.Windows.Forms.RichTextBoxFinds))
                 Else
                     ' The selection is not a match, so this click only selects the next match;

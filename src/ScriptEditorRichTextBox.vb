@@ -46,7 +46,7 @@ Public Class ScriptEditorRichTextBox
 
     Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
         MyBase.OnKeyDown(e)
-        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso e.KeyCode = Keys.Tab AndAlso Not e.Handled Then
+        If e.KeyCode = Keys.Tab AndAlso Not e.Handled AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then
             Dim press As New KeyPressEventArgs(ControlChars.Tab)
             OnKeyPress(press)
             e.Handled = press.Handled
