@@ -3,13 +3,6 @@ Imports System.Globalization
 
 Module GeneralFunctionsModule
 
-    ''' <summary>
-    ''' Message numbers sent with SendMessageLong to the script rich text box.
-    ''' </summary>
-    Friend Const GetLineCountConstant As Integer = 186
-    Friend Const LineFromCharacterConstant As Integer = 201
-    Friend Const LineIndexConstant As Integer = 187
-
     Friend ConvertMacrosBoolean As Boolean
     Friend ConvertCommandsAndFunctionsBoolean As Boolean = True
     Friend AutoNestBoolean As Boolean
@@ -86,15 +79,11 @@ Module GeneralFunctionsModule
             debugConsole.WaitForExit()
 
             If debugConsole.ExitCode = -1 Then
-                newDebugInfo &= "- Debugging was stopped by the user." & Chr(13) & Chr(10)
-                ' Jumps past the error branch to the shared closing line. The error branch reaches
-                ' that line by falling through.
-                GoTo DebugInfoFlag
+                newDebugInfo &= "- Debugging was stopped by the user." & vbCrLf
             ElseIf debugConsole.ExitCode = 0 Then
-                newDebugInfo &= "- KiXtart exited normally." & Chr(13) & Chr(10)
-                GoTo DebugInfoFlag
+                newDebugInfo &= "- KiXtart exited normally." & vbCrLf
             Else
-                newDebugInfo &= "- KiXtart exited with a error." & Chr(13) & Chr(10)
+                newDebugInfo &= "- KiXtart exited with a error." & vbCrLf
             End If
 
         Catch myERR As Win32Exception
@@ -102,16 +91,15 @@ Module GeneralFunctionsModule
             Const ERROR_ACCESS_DENIED As Integer = 5
 
             If myERR.NativeErrorCode = ERROR_FILE_NOT_FOUND Then
-                newDebugInfo &= "- I could not find KiXtart in the location specified!" & Chr(13) & Chr(10)
+                newDebugInfo &= "- I could not find KiXtart in the location specified!" & vbCrLf
             ElseIf myERR.NativeErrorCode = ERROR_ACCESS_DENIED Then
-                newDebugInfo &= "- I do not have permission to run KiXtart on this system!" & Chr(13) & Chr(10)
+                newDebugInfo &= "- I do not have permission to run KiXtart on this system!" & vbCrLf
             Else
-                newDebugInfo &= "- I encountered a unknown error trying to execute KiXtart." & Chr(13) & Chr(10)
+                newDebugInfo &= "- I encountered a unknown error trying to execute KiXtart." & vbCrLf
             End If
         End Try
 
-DebugInfoFlag:
-        newDebugInfo &= "- Finished executing KiXtart." & Chr(13) & Chr(10)
+        newDebugInfo &= "- Finished executing KiXtart." & vbCrLf
 
         'clean up
         debugConsole.Close()

@@ -74,7 +74,7 @@ Public Class GoToForm
         End If
 
         'set maximum line number
-        ToolTip1.SetToolTip(txtLineNumber, "Enter the line number to jump to (from 1 to " & UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, GetLineCountConstant, 0, 0) & ")")
+        ToolTip1.SetToolTip(txtLineNumber, "Enter the line number to jump to (from 1 to " & UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0) & ")")
 
         'restore the selected text
         MainForm.ScriptRichTextBox.SelectionStart = oldstart
@@ -143,10 +143,10 @@ Public Class GoToForm
 
             'make sure that linenum is numeric, if it is... then that's the line number to goto
             If IsNumeric(linenum) Then
-                If linenum >= 1 AndAlso linenum <= UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, GetLineCountConstant, 0, 0) Then
-                    MainForm.ScriptRichTextBox.SelectionStart = UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, LineIndexConstant, Val(Trim(txtLineNumber.Text)) - 1, 0)
+                If linenum >= 1 AndAlso linenum <= UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0) Then
+                    MainForm.ScriptRichTextBox.SelectionStart = UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, EM_LINEINDEX, Val(Trim(txtLineNumber.Text)) - 1, 0)
                 Else
-                    MsgBox("The line number must be a numeric number between 1 and " & UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, GetLineCountConstant, 0, 0), MsgBoxStyle.OkOnly, "Invalid Line Number")
+                    MsgBox("The line number must be a numeric number between 1 and " & UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0), MsgBoxStyle.OkOnly, "Invalid Line Number")
                     Exit Sub
                 End If
             End If

@@ -12,10 +12,9 @@ Partial Public Class MainForm
       ' it. With a 40-character header the caret ends at 40.
       ScriptRichTextBox.SelectionStart = 0
       ScriptRichTextBox.SelectionLength = 0
-      Dim CursorPosition As Integer = ScriptRichTextBox.SelectionStart
       ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString(ScriptHeaderForm.Header)
       ScriptRichTextBox.SelectionLength = 0
-      ScriptRichTextBox.SelectionStart = CursorPosition + Len(ScriptHeaderForm.Header)
+      ScriptRichTextBox.SelectionStart = Len(ScriptHeaderForm.Header)
       Backup()
     End If
     ScriptHeaderForm = Nothing
@@ -39,7 +38,7 @@ Partial Public Class MainForm
 
   Private Sub TextFromAFileToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextFromAFileToolStripMenuItem.Click
     'Setup to run the Text From A File.
-    Dim OpenFile As New OpenFileDialog
+    Dim odBrowseForFile As New OpenFileDialog
     If (LastOpenedFileExtensionString = "") Then
       LastOpenedFileExtensionString = ".kix"
     End If
@@ -50,7 +49,7 @@ Partial Public Class MainForm
           "*.kxf;*.kix;*.kxs;*.scr;*.udf;*.txt|All files (*.*)|*.*"
     Dim sFileName As String
     'Display dialog to user to find file to read from.
-    With OpenFile
+    With odBrowseForFile
       .Title = "Insert File..."
       .Filter = FileFilterString
       If .ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -67,7 +66,7 @@ Partial Public Class MainForm
         Exit Sub
       End If
     End With
-    OpenFile = Nothing
+    odBrowseForFile = Nothing
     'Try to run the Text From A File.
     Dim TextFromFileForm As New InsertTextFromFileForm
     Dim sr As New StreamReader(sFileName)
@@ -208,7 +207,7 @@ Partial Public Class MainForm
     HandleKeypressBoolean = False
     'Handle the KeyDown event for the function, help, escape, up, down, F13, F14, F15, Control, & Alt keys.
     'Handle function keys. (F1-F12, SHIFT+F1-SHIFT+F3, CTRL+F, & CTRL+G)
-    If e.KeyValue >= 112 And e.KeyValue <= 122 Then
+    If e.KeyValue >= Keys.F1 And e.KeyValue <= Keys.F11 Then
       HandleKeypressBoolean = True
       Exit Sub
       'Handle the indenting of script code when pressing TAB on a selection that spans more than one line.
@@ -226,7 +225,7 @@ Partial Public Class MainForm
       HandleKeypressBoolean = True
       Exit Sub
       'Handle the creation of multi-celled tables
-    ElseIf e.KeyValue >= 91 And e.KeyValue <= 93 Then
+    ElseIf e.KeyValue >= Keys.LWin And e.KeyValue <= Keys.Apps Then
       'Don't backup for multi-celled tables.
       Exit Sub
       'Handle the pasting of text in plain text format when pressing SHIFT + INSERT.
@@ -248,7 +247,7 @@ Partial Public Class MainForm
       Exit Sub
       'Handle the rest of the keys & stuff.
       'If a backup was done during the LostFocus event, don't back up again.
-    ElseIf Not DocumentChangedBoolean And Not (IsControlKey(CInt(e.KeyCode)) Or e.KeyValue = 12 Or e.KeyValue = 40 Or e.KeyValue = 38 Or e.KeyValue = 32) Then
+    ElseIf Not DocumentChangedBoolean And Not (IsControlKey(e.KeyCode) Or e.KeyValue = Keys.Clear Or e.KeyValue = Keys.Down Or e.KeyValue = Keys.Up Or e.KeyValue = Keys.Space) Then
       Backup()
       'If the Minimize or Maximize button are pressed, Update the Caption
     Else
@@ -274,10 +273,10 @@ Partial Public Class MainForm
       Exit Sub
     End If
     'Check if the control key was pressed.
-    If (e.KeyValue >= 112 And e.KeyValue <= 122) Then
+    If (e.KeyValue >= Keys.F1 And e.KeyValue <= Keys.F11) Then
       Exit Sub
       'Handle multi-cell cut and paste
-    ElseIf (e.KeyValue >= 91 And e.KeyValue <= 93) Then
+    ElseIf (e.KeyValue >= Keys.LWin And e.KeyValue <= Keys.Apps) Then
       Exit Sub
     ElseIf (e.KeyCode = Keys.Control) Then
       Exit Sub
@@ -290,7 +289,7 @@ Partial Public Class MainForm
     ElseIf HandleKeypressBoolean Then
       Exit Sub
       'Handles the Backup.
-    ElseIf Not (IsControlKey(CInt(e.KeyCode)) Or e.KeyValue = 12 Or e.KeyValue = 40 Or e.KeyValue = 38 Or e.KeyValue = 32) Then
+    ElseIf Not (IsControlKey(e.KeyCode) Or e.KeyValue = Keys.Clear Or e.KeyValue = Keys.Down Or e.KeyValue = Keys.Up Or e.KeyValue = Keys.Space) Then
       Backup()
     Else
       'If the Minimize or Maximize button are pressed, Update The Caption
@@ -485,11 +484,11 @@ Partial Public Class MainForm
     'Check if Enter pressed
     If e.KeyCode = Keys.Enter Then
       ' Val turns non-numeric text into 0; a Double holds any number typed without overflowing.
-      Dim LineNumberToGoToInt As Double = Val(Trim(GoToLineNumberToolStripTextBox.Text))
+      Dim LineNumberToGoTo As Double = Val(Trim(GoToLineNumberToolStripTextBox.Text))
       'Check if a numeric value is typed in
-      If IsNumeric(LineNumberToGoToInt) Then
+      If IsNumeric(LineNumberToGoTo) Then
         'Check if entered line number is within range
-        If LineNumberToGoToInt >= 1 AndAlso LineNumberToGoToInt <= UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0) Then
+        If LineNumberToGoTo >= 1 AndAlso LineNumberToGoTo <= UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0) Then
           'If so, go place the cursor on the selected line
           ScriptRichTextBox.SelectionStart = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEINDEX, CInt(Val(Trim(GoToLineNumberToolStripTextBox.Text)) - 1), 0)
           IgnoreKeyOnGoToBoolean = True
@@ -574,17 +573,17 @@ Partial Public Class MainForm
 
   Private Sub PopulateMRUList()
 
-    Dim DoneAdding As Boolean
+    Dim AnyFileAdded As Boolean
 
     RecentFilesToolStripMenuItem.DropDownItems.Clear()
     ' The list is rebuilt from the settings into 16 blank slots, MRU0 to MRU15.
     ReDim MostRecentlyUsedFilePathsStringArray(15)
 
     Dim ItemIndex As Integer
-    Dim ZeroInt As Integer = 0
+    Dim SkippedCount As Integer = 0
     Dim mySetting As String
 
-    For ItemIndex = 0 To CInt(My.Settings.GeneralMRUSize - 1)
+    For ItemIndex = 0 To My.Settings.GeneralMRUSize - 1
       Try
         Select Case ItemIndex
           Case Is = 0
@@ -623,28 +622,28 @@ Partial Public Class MainForm
             mySetting = My.Settings.MRU15
         End Select
         If My.Computer.FileSystem.FileExists(mySetting) Then
-          DoneAdding = True
-          ' ZeroInt counts settings that were skipped, so the paths that still exist are packed
+          AnyFileAdded = True
+          ' SkippedCount counts settings that were skipped, so the paths that still exist are packed
           ' with no gaps. If MRU0 is missing and MRU1 exists, MRU1 is stored at index 0 and
           ' labelled "1 - name". A write outside the array's bounds lands in the Catch and counts
           ' as a skip.
-          MostRecentlyUsedFilePathsStringArray(ItemIndex - ZeroInt) = mySetting
+          MostRecentlyUsedFilePathsStringArray(ItemIndex - SkippedCount) = mySetting
           Dim MRUToolStripButton As New ToolStripButton
           ' The leading number must stay in front of " - ", because MRUMenuClick parses it back to
           ' find the array index.
-          MRUToolStripButton.Text = CStr(ItemIndex - ZeroInt + 1) & " - " & My.Computer.FileSystem.GetName(mySetting)
+          MRUToolStripButton.Text = CStr(ItemIndex - SkippedCount + 1) & " - " & My.Computer.FileSystem.GetName(mySetting)
           RecentFilesToolStripMenuItem.DropDownItems.Add(MRUToolStripButton)
           AddHandler MRUToolStripButton.Click, AddressOf MRUMenuClick
         Else
-          ZeroInt += 1
+          SkippedCount += 1
         End If
       Catch ex As Exception
-        ZeroInt += 1
+        SkippedCount += 1
       End Try
     Next ItemIndex
-    ' DoneAdding stays False only when no stored path exists, so "(None)" is the only item in that
+    ' AnyFileAdded stays False only when no stored path exists, so "(None)" is the only item in that
     ' case.
-    If Not DoneAdding Then RecentFilesToolStripMenuItem.DropDownItems.Add("(None)")
+    If Not AnyFileAdded Then RecentFilesToolStripMenuItem.DropDownItems.Add("(None)")
 
     If RecentFilesToolStripMenuItem.DropDownItems.Count <= 0 Then
       ClearMRUListToolStripMenuItem.Enabled = False

@@ -36,20 +36,20 @@ Partial Public Class MainForm
     Private Sub AddtoMRUs(ByRef strFilePath As String)
         Dim lngILoop As Integer
         Dim lngJLoop As Integer
-        Dim FileExists As Boolean
+        Dim AlreadyInList As Boolean
 
         'Move other items down, or move old item to the top, depending on whether the item is in the list already.
-        FileExists = False
+        AlreadyInList = False
         ' The loop bound comes from the menu's item count, but the array is indexed directly. The
         ' array must therefore hold at least as many entries as the menu has items.
         For lngILoop = 0 To RecentFilesToolStripMenuItem.DropDownItems.Count - 1
             ' Entries match on file name alone. The same name in another folder counts as the same
             ' entry, so the old path is removed and the new path goes to slot 0.
             If My.Computer.FileSystem.GetName(strFilePath) = My.Computer.FileSystem.GetName(MostRecentlyUsedFilePathsStringArray(lngILoop)) Then
-                FileExists = True 'If the file exists, change FileExists to True so the replacement logic doesn't kick in below
+                AlreadyInList = True 'If the file is already listed, change AlreadyInList to True so the replacement logic doesn't kick in below
                 ' A match at index 16 counts as not found, so the full shift below runs instead.
                 If lngILoop = 16 Then
-                    FileExists = False
+                    AlreadyInList = False
                 End If
                 ' Copies run from the highest slot down so each entry moves before it is
                 ' overwritten. Example: with A,B,C,D and C matched at index 2, the list becomes
@@ -75,7 +75,7 @@ Partial Public Class MainForm
         Next
 
         ' For a new file, every entry moves down one slot and whatever was in slot 15 is dropped.
-        If FileExists = False Then
+        If AlreadyInList = False Then
             MostRecentlyUsedFilePathsStringArray(15) = MostRecentlyUsedFilePathsStringArray(14)
             MostRecentlyUsedFilePathsStringArray(14) = MostRecentlyUsedFilePathsStringArray(13)
             MostRecentlyUsedFilePathsStringArray(13) = MostRecentlyUsedFilePathsStringArray(12)
@@ -131,7 +131,7 @@ Partial Public Class MainForm
         Dim strFilePaths() As String
         Dim FileArray() As String
         Dim ItemCounter As Integer
-        Dim FilesFound As Integer
+        Dim MissingFileCount As Integer
         Dim strFavoritesDirectory As String
         Dim ToolStripItemOne As ToolStripButton
         Dim ToolStripItemTwo As ToolStripButton
@@ -189,7 +189,7 @@ Partial Public Class MainForm
         End If
 
         'Populate the array with the files that were found within the favorites directory
-        FilesFound = 0
+        MissingFileCount = 0
         If Not strFilePaths Is Nothing Then
             ' The sort is by full path; with a single directory this is name order.
             Array.Sort(strFilePaths)
@@ -202,12 +202,12 @@ Partial Public Class MainForm
                     Dim newtoolstripbutton As ToolStripButton = New ToolStripButton
                     ' Files that vanished since the listing are skipped without using up a number.
                     ' With indexes 0 and 2 present and 1 missing, the menu shows 1 and 2.
-                    newtoolstripbutton.Text = ItemCounter - FilesFound + 1 & " - " & My.Computer.FileSystem.GetName(FavoritesFilePathStringArray(ItemCounter))
+                    newtoolstripbutton.Text = ItemCounter - MissingFileCount + 1 & " - " & My.Computer.FileSystem.GetName(FavoritesFilePathStringArray(ItemCounter))
                     FavoritesToolStripMenuItem.DropDownItems.Add(newtoolstripbutton)
 
                     AddHandler newtoolstripbutton.Click, AddressOf FavoritesMenuClick
                 Else
-                    FilesFound = FilesFound + 1   'This variable gets the total number of files that have been removed sense the favorites menu was loaded (to adjust the favorite number shown in the menu.
+                    MissingFileCount = MissingFileCount + 1   'This variable gets the total number of files that have been removed sense the favorites menu was loaded (to adjust the favorite number shown in the menu.
                 End If
             Next
 
@@ -365,7 +365,7 @@ Partial Public Class MainForm
         updateLineNumberLabel()
 
         'Ceck if Caps Lock is on:
-        If UnsafeNativeMethods.GetKeyState(20) = 1 Then
+        If UnsafeNativeMethods.GetKeyState(Keys.CapsLock) = 1 Then
             ' Only an exact return of 1 shows CAPS; any other value clears the label. The NUM
             ' check below follows the same rule.
             StatusStriponFormMain.Items(1).Text = "CAPS"
@@ -374,14 +374,14 @@ Partial Public Class MainForm
         End If
 
         'Check if Num Lock is on:
-        If UnsafeNativeMethods.GetKeyState(144) = 1 Then
+        If UnsafeNativeMethods.GetKeyState(Keys.NumLock) = 1 Then
             StatusStriponFormMain.Items(2).Text = "NUM"
         Else
             StatusStriponFormMain.Items(2).Text = ""
         End If
 
         'Check if Overwrite is on
-        If UnsafeNativeMethods.GetKeyState(45) = 0 Then
+        If UnsafeNativeMethods.GetKeyState(Keys.Insert) = 0 Then
             StatusStriponFormMain.Items(3).Text = ""
         Else
             ' The overwrite test is reversed: any nonzero return shows OVR.
@@ -549,7 +549,7 @@ Partial Public Class MainForm
         'key codes
         Select Case KeyCode
             ' Only these codes return True; every other code counts as printable.
-            Case 16, 17, 33, 34, 35, 36, 37, 39
+            Case Keys.ShiftKey, Keys.ControlKey, Keys.PageUp, Keys.PageDown, Keys.End, Keys.Home, Keys.Left, Keys.Right
                 IsControlKey = True
             Case Else
                 IsControlKey = False
@@ -558,13 +558,13 @@ Partial Public Class MainForm
 
     Private Sub HighlightTheCurrentLineinRTB(ByVal lngStartingLine As Integer, ByVal lngEndingLine As Integer)
         'This routine is used for debugging only
-        ScriptRichTextBox.SelectionStart = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, 187, lngStartingLine, 0)
+        ScriptRichTextBox.SelectionStart = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEINDEX, lngStartingLine, 0)
         ' A result of -1 for the ending line moves the end back one line, so the selection length
         ' is taken from that line's value instead.
-        If UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, 187, lngEndingLine, 0) = -1 Then
+        If UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEINDEX, lngEndingLine, 0) = -1 Then
             lngEndingLine = lngEndingLine - 1
         End If
-        ScriptRichTextBox.SelectionLength = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, 187, lngEndingLine, 0) - ScriptRichTextBox.SelectionStart
+        ScriptRichTextBox.SelectionLength = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEINDEX, lngEndingLine, 0) - ScriptRichTextBox.SelectionStart
 
     End Sub
 
@@ -574,12 +574,12 @@ Partial Public Class MainForm
         CurrentLineNumberInteger = ScriptRichTextBox.GetLineFromCharIndex(ScriptRichTextBox.SelectionStart) + 1
 
         ' GetLineFromCharIndex is zero-based, so CurrentLineNumberInteger is one more and is
-        ' decreased again for message 187. The column is the caret offset minus that message's
+        ' decreased again for EM_LINEINDEX. The column is the caret offset minus that message's
         ' result, plus one: an offset of 25 with a result of 20 gives Col 6.
-        LineColumnToolStripLabel.Text = "Ln " & CurrentLineNumberInteger & ", Col " & ScriptRichTextBox.SelectionStart + 1 - UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, 187, CurrentLineNumberInteger - 1, 0)
+        LineColumnToolStripLabel.Text = "Ln " & CurrentLineNumberInteger & ", Col " & ScriptRichTextBox.SelectionStart + 1 - UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEINDEX, CurrentLineNumberInteger - 1, 0)
 
         'Update tooltip on the "Go To" toolstrip
-        GoToLineNumberToolStripTextBox.ToolTipText = "Enter the line number to jump to (from 1 to " & UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, 186, 0, 0) & ")"
+        GoToLineNumberToolStripTextBox.ToolTipText = "Enter the line number to jump to (from 1 to " & UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0) & ")"
     End Sub
 
     ''' <summary>

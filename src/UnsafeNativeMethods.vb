@@ -5,9 +5,12 @@
 ''' </summary>
 Friend Module UnsafeNativeMethods
 
-    Friend Const EM_GETLINECOUNT As Integer = GetLineCountConstant
-    Friend Const EM_LINEINDEX As Integer = LineIndexConstant
-    Friend Const EM_LINEFROMCHAR As Integer = LineFromCharacterConstant
+    ''' <summary>
+    ''' Message numbers sent with SendMessageLong to the script rich text box.
+    ''' </summary>
+    Friend Const EM_GETLINECOUNT As Integer = 186
+    Friend Const EM_LINEINDEX As Integer = 187
+    Friend Const EM_LINEFROMCHAR As Integer = 201
 
     ''' <summary>
     ''' EM_GETLINECOUNT gives the number of lines, EM_LINEINDEX the first character of line wParam
@@ -32,14 +35,14 @@ Friend Module UnsafeNativeMethods
     End Function
 
     ''' <summary>
-    ''' 1 when Caps Lock (20) or Num Lock (144) is toggled on, else 0. Mono's text boxes have no
-    ''' overwrite mode, so Insert (45) always answers 0.
+    ''' 1 when Caps Lock or Num Lock is toggled on, else 0. Mono's text boxes have no overwrite mode,
+    ''' so Insert always answers 0.
     ''' </summary>
     Friend Function GetKeyState(ByVal nVirtKey As Integer) As Short
         Select Case nVirtKey
-            Case 20
+            Case Keys.CapsLock
                 Return If(Control.IsKeyLocked(Keys.CapsLock), 1S, 0S)
-            Case 144
+            Case Keys.NumLock
                 Return If(Control.IsKeyLocked(Keys.NumLock), 1S, 0S)
         End Select
         Return 0
