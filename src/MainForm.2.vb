@@ -613,7 +613,6 @@ PerformSettingsSave:
     Private Sub RichTextFormatrtfToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RichTextFormatrtfToolStripMenuItem.Click
 
         Dim myDialogBox As New SaveFileDialog
-        Dim newFilenameString As String
 
         If LastOpenedFileExtensionString = "" Then LastOpenedFileExtensionString = ".rtf"
         If LastOpenedFilePathString = "" Then LastOpenedFilePathString = Application.StartupPath
@@ -631,8 +630,7 @@ PerformSettingsSave:
                 If Len(.FileName) = 0 Then Exit Sub
 
                 'save the document as rich text
-                newFilenameString = .FileName
-                ScriptRichTextBox.SaveFile(newFilenameString)
+                ScriptRichTextBox.SaveFile(.FileName)
 
             End If
         End With
@@ -642,7 +640,7 @@ PerformSettingsSave:
     End Sub
 
     'save as webpage
-    Private Sub WebPAgehtmhtmlToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebPAgehtmhtmlToolStripMenuItem.Click
+    Private Sub WebPagehtmhtmlToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebPagehtmhtmlToolStripMenuItem.Click
 
         Dim oldSelectionStart As Integer
         Dim oldSelectionLength As Integer
@@ -671,7 +669,7 @@ PerformSettingsSave:
     'print script
     Private Sub PrintToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
 
-        Dim fileReader As String
+        Dim printTextString As String
         Dim tempFileString As String
         Dim pd As System.Drawing.Printing.PrintDocument
         Dim pdi As New PrintDialog()
@@ -679,11 +677,11 @@ PerformSettingsSave:
 
         'not sure how reliable this is, but try to move all tabs to a space or two...
         tempFileString = My.Computer.FileSystem.GetTempFileName
-        fileReader = Replace$(ScriptRichTextBox.Text, vbTab, "     ")
+        printTextString = Replace$(ScriptRichTextBox.Text, vbTab, "     ")
         Dim oFile As New StreamWriter(tempFileString)
 
         'write the editing file to a temp location to be worked with
-        oFile.Write(fileReader)
+        oFile.Write(printTextString)
 
         'close out the temp file
         oFile.Close()
@@ -741,7 +739,7 @@ PerformSettingsSave:
 
         If My.Computer.FileSystem.FileExists(UndoBufferFilePathStringArray(UndoPositionInteger - 1)) Then
             ScriptRichTextBox.LoadFile(UndoBufferFilePathStringArray(UndoPositionInteger - 1), RichTextBoxStreamType.RichText)
-            ScriptRichTextBox.SelectionStart = UndoBufferCursorPostionIntegerArray(UndoPositionInteger - 1)
+            ScriptRichTextBox.SelectionStart = UndoBufferCursorPositionIntegerArray(UndoPositionInteger - 1)
             If UndoPositionInteger > 1 Then UndoPositionInteger = UndoPositionInteger - 1
             If UndoPositionInteger < 2 Then
                 UndoToolStripMenuItem.Enabled = False
@@ -765,7 +763,7 @@ PerformSettingsSave:
         UndoToolStripMenuItem.Enabled = True
         If My.Computer.FileSystem.FileExists(UndoBufferFilePathStringArray(UndoPositionInteger + 1)) Then
             ScriptRichTextBox.LoadFile(UndoBufferFilePathStringArray(UndoPositionInteger + 1), RichTextBoxStreamType.RichText)
-            ScriptRichTextBox.SelectionStart = UndoBufferCursorPostionIntegerArray(UndoPositionInteger + 1)
+            ScriptRichTextBox.SelectionStart = UndoBufferCursorPositionIntegerArray(UndoPositionInteger + 1)
             UndoPositionInteger = UndoPositionInteger + 1
             If UndoPositionInteger = UndoCountInteger Then
                 RedoToolStripMenuItem.Enabled = False
@@ -802,9 +800,7 @@ PerformSettingsSave:
     Private Sub StraightHTMLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StraightHTMLToolStripMenuItem.Click
 
         'get the completely selected text and pass it to the HTML routine
-        Dim insertText As String = ScriptRichTextBox.SelectedRtf
-
-        ExportAsHTML(insertText, 1)
+        ExportAsHTML(ScriptRichTextBox.SelectedRtf, 1)
 
     End Sub
 

@@ -63,7 +63,6 @@ Partial Public Class MainForm
 
     End Sub
     Private Sub OutdentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutdentToolStripMenuItem.Click
-        Dim i As Integer = 0
         Dim startLine As Integer
         Dim curLine As Integer
         Dim endLine As Integer
@@ -100,9 +99,6 @@ Partial Public Class MainForm
                     .SelectionLength = 1
                     If .SelectedText = vbTab Or .SelectedText = " " Then
                         .SelectedText = ""
-                        ' i counts only the lines that actually lost a character, not every line
-                        ' visited.
-                        i += 1
                     End If
 
                 End With
@@ -218,15 +214,15 @@ Partial Public Class MainForm
         RunScript(1)
     End Sub
     Private Sub PretokenizeScriptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PretokenizeScriptToolStripMenuItem.Click
-        Dim sTempString As String
+        Dim sKixtartPath As String
         Dim sUsePassword As String = ""
-        Dim sPassword As String = ""
+        Dim sCommandString As String = ""
         ' With DebugClearInfo off, entries from earlier commands stay in myDebugInfo and this
         ' run's lines are appended after them.
         If My.Settings.DebugClearInfo Then myDebugInfo = ""
         ' KixtartFound is called before the saved check, so it runs even when the command is then
         ' cancelled.
-        sTempString = KixtartFound()
+        sKixtartPath = KixtartFound()
         myDebugInfo &= "- Pre-tokenize command issued" & vbLf
         ' The external command receives CurrentFileString, a path, so edits not yet written to
         ' that file would not be tokenized. The check stops the command before anything is run or
@@ -248,30 +244,30 @@ Partial Public Class MainForm
                 Exit Sub
             Else
                 myDebugInfo &= "- Script will be protected with a password..." & vbCrLf
-                ' The command is sTempString, then a closing quote, a space, the file path in its
+                ' The command is sKixtartPath, then a closing quote, a space, the file path in its
                 ' own quotes, and the switches. Example with path C:\s\a.kix and password abc:
-                ' sTempString followed by " "C:\s\a.kix" -u:abc -t.
-                sPassword = sTempString & Chr(34) & " " & Chr(34) & CurrentFileString & Chr(34) & " -u:" & sUsePassword & " -t"
+                ' sKixtartPath followed by " "C:\s\a.kix" -u:abc -t.
+                sCommandString = sKixtartPath & Chr(34) & " " & Chr(34) & CurrentFileString & Chr(34) & " -u:" & sUsePassword & " -t"
             End If
         Else
-            sPassword = sTempString & Chr(34) & " " & Chr(34) & CurrentFileString & Chr(34) & " -t"
+            sCommandString = sKixtartPath & Chr(34) & " " & Chr(34) & CurrentFileString & Chr(34) & " -t"
         End If
 
         myDebugInfo &= "- Script is being pre-tokenized..." & vbCrLf
 
-        Dim sLoggedCommand As String = sPassword
-        ' Only the logged copy is masked, and the unmasked sPassword is what gets run. Replace
+        Dim sLoggedCommand As String = sCommandString
+        ' Only the logged copy is masked, and the unmasked sCommandString is what gets run. Replace
         ' swaps the trailing " -u:<password> -t" pair for " -u:**** -t", so the typed password
         ' does not appear in the debug log.
-        If Len(sUsePassword) > 0 Then sLoggedCommand = Replace(sPassword, " -u:" & sUsePassword & " -t", " -u:**** -t")
+        If Len(sUsePassword) > 0 Then sLoggedCommand = Replace(sCommandString, " -u:" & sUsePassword & " -t", " -u:**** -t")
         myDebugInfo &= "- Command to pass is " & sLoggedCommand & vbCrLf
-        myDebugInfo &= "- Starting Debug at " & CStr(TimeOfDay) & "." & vbCrLf
+        myDebugInfo &= "- Starting Debug at " & TimeOfDay & "." & vbCrLf
 
         ' The console output is appended before the end time, so the start and end stamps bracket
         ' it in the log.
-        myDebugInfo &= RunCommandInConsole(sPassword) & "- Ended pre-tokenize at " & CStr(TimeOfDay) & "." & vbCrLf
+        myDebugInfo &= RunCommandInConsole(sCommandString) & "- Ended pre-tokenize at " & TimeOfDay & "." & vbCrLf
     End Sub
-    Private Sub RefreshGroupMembershipInfoCacheiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshGroupMembershipInfoCachefToolStripMenuItem.Click
+    Private Sub RefreshGroupMembershipInfoCachefToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshGroupMembershipInfoCachefToolStripMenuItem.Click
         ' The click only flips Checked, and no other state changes here.
         RefreshGroupMembershipInfoCachefToolStripMenuItem.Checked = Not RefreshGroupMembershipInfoCachefToolStripMenuItem.Checked
     End Sub

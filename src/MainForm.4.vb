@@ -204,7 +204,7 @@ Partial Public Class MainForm
         ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString("GETFILESIZE(""filename"")")
     End Sub
 
-    Private Sub FateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem.Click
+    Private Sub DateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem.Click
         ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString("GETFILETIME(""filename"")")
     End Sub
 

@@ -22,7 +22,7 @@ Partial Class MainForm
     Friend WithEvents AttributesOfAFileGETFILEATTRToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SetAttributesOnAFileSETFILEATTRToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SizeOfAFileGETFILESIZEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VersionOfAFileGETFILEVERSIONToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReadALineFromAFileREADLINEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WriteALineToAFileWRITELINEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

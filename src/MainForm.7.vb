@@ -18,9 +18,7 @@ Partial Public Class MainForm
                 SaveToolStripMenuItem_Click(Me, New System.EventArgs)
                 If DocumentChangedBoolean Then Return False
             Else
-                Select Case MsgBox("You have made changes to the current document.  Would you like to save the document?", CType(MsgBoxStyle.AbortRetryIgnore Or _
-                                                                                                                               MsgBoxStyle.OkCancel Or _
-                                                                                                                               MsgBoxStyle.Information, MsgBoxStyle), "Save Changes?")
+                Select Case MsgBox("You have made changes to the current document.  Would you like to save the document?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Information, "Save Changes?")
                     Case MsgBoxResult.Yes
                         SaveToolStripMenuItem_Click(Me, New System.EventArgs)
                         If DocumentChangedBoolean Then Return False
@@ -126,9 +124,8 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub RunScript(ByVal runmode As Short)
         Dim kixloc As String
-        Dim myComand As String = ""
+        Dim myCommand As String = ""
         Dim myTempFile As String = ""
-        Dim myResults As String
         Dim CmdPara As String
 
         kixloc = KixtartFound()
@@ -148,7 +145,7 @@ Partial Public Class MainForm
                     ' The temp file is written straight through SaveFile rather than FileSave, so
                     ' the document stays marked as changed and its undo history is kept.
                     ScriptRichTextBox.SaveFile(myTempFile, RichTextBoxStreamType.PlainText)
-                    myComand = kixloc & Chr(34) & " " & Chr(34) & myTempFile
+                    myCommand = kixloc & Chr(34) & " " & Chr(34) & myTempFile
                     My.Settings.DebugLastTempFileName = myTempFile
                 Else
                     If CurrentFileString = "" Then
@@ -157,7 +154,7 @@ Partial Public Class MainForm
                         Exit Sub
                     End If
                     If Not FileSaved() Then myDebugInfo &= "- File has changed but was not saved.  Debugging last saved version." & ControlChars.NewLine
-                    myComand = kixloc & Chr(34) & " " & Chr(34) & CurrentFileString
+                    myCommand = kixloc & Chr(34) & " " & Chr(34) & CurrentFileString
                 End If
             Else
                 If CurrentFileString = "" Then
@@ -166,7 +163,7 @@ Partial Public Class MainForm
                     Exit Sub
                 End If
                 myDebugInfo &= "- File hasn't been changed since last save.  Debugging current version." & ControlChars.NewLine
-                myComand = kixloc & Chr(34) & " " & Chr(34) & CurrentFileString
+                myCommand = kixloc & Chr(34) & " " & Chr(34) & CurrentFileString
             End If
             CmdPara = ""
             ' Switches come from the checked menu items: -f for the group cache refresh and -i for
@@ -174,11 +171,10 @@ Partial Public Class MainForm
             If RefreshGroupMembershipInfoCachefToolStripMenuItem.Checked Then CmdPara &= " -f"
             If InvisibleModeiToolStripMenuItem.Checked Then CmdPara &= " -i"
             If runmode = 1 Then CmdPara &= " -d"
-            If Len(CmdPara) > 0 Then myComand &= Chr(34) & CmdPara
-            myDebugInfo &= "- Command to pass is " & myComand & ControlChars.NewLine & _
+            If Len(CmdPara) > 0 Then myCommand &= Chr(34) & CmdPara
+            myDebugInfo &= "- Command to pass is " & myCommand & ControlChars.NewLine & _
                 "- Starting Debug at " & TimeOfDay & "." & ControlChars.NewLine
-            myResults = RunCommandInConsole(myComand)
-            myDebugInfo &= myResults & _
+            myDebugInfo &= RunCommandInConsole(myCommand) & _
                 "- Ended Debug at " & TimeOfDay & "." & ControlChars.NewLine
             ' myTempFile stays empty when no temp file was made, so the existence check skips
             ' deletion in that case. The temp file is removed once RunCommandInConsole returns.
@@ -430,13 +426,13 @@ Partial Public Class MainForm
         ' bound 20 before slot 11 is written.
         If UndoCountInteger Mod 10 = 0 Then
             ReDim Preserve UndoBufferFilePathStringArray(UndoCountInteger + 10)
-            ReDim Preserve UndoBufferCursorPostionIntegerArray(UndoCountInteger + 10)
+            ReDim Preserve UndoBufferCursorPositionIntegerArray(UndoCountInteger + 10)
         End If
 
         UndoCountInteger += 1
         UndoBufferFilePathStringArray(UndoCountInteger) = My.Computer.FileSystem.GetTempFileName
         ' The caret position is kept with each snapshot so it can be put back along with the text.
-        UndoBufferCursorPostionIntegerArray(UndoCountInteger) = ScriptRichTextBox.SelectionStart
+        UndoBufferCursorPositionIntegerArray(UndoCountInteger) = ScriptRichTextBox.SelectionStart
         ' Snapshots are saved as RichText rather than plain text, so restoring one brings back the
         ' colouring as well as the words.
         ScriptRichTextBox.SaveFile(UndoBufferFilePathStringArray(UndoCountInteger), RichTextBoxStreamType.RichText)
@@ -479,36 +475,36 @@ Partial Public Class MainForm
         'This can be a timmer controled by the gui thread.  Note that this needs to put a tiny amout of text and then scale to allow for many different
         'fonts for the main script text box 
         'Refresh the line numbers according to the current scroll position.
-        Dim tmpChar As Integer
-        Dim firstChar As Integer
-        Dim lastChar As Integer
-        Dim s As String
+        Dim charIndex As Integer
         Dim firstLine As Integer
-        Dim tmpStr As String
+        Dim lastLine As Integer
+        Dim s As String
+        Dim lineIndex As Integer
+        Dim oldText As String
 
         If IsProcessingTextBoolean Then Exit Sub
         If myLineNumberingLabel.Visible = False Then Exit Sub   'Don't calculate or change anything if the lable is not displayed
 
-        tmpStr = myLineNumberingLabel.Text
+        oldText = myLineNumberingLabel.Text
         ' Adjust the font size so it is a bit smaller than the text editor
         myLineNumberingLabel.Font = New Font(ScriptRichTextBox.Font.FontFamily, ScriptRichTextBox.Font.Size - 0.28F)
 
         ' GetCharIndexFromPosition gives a character index and GetLineFromCharIndex turns it into
-        ' a zero-based line, so firstChar and lastChar hold line numbers here.
-        tmpChar = ScriptRichTextBox.GetCharIndexFromPosition(New Point(1, 1))
-        firstChar = ScriptRichTextBox.GetLineFromCharIndex(tmpChar)
+        ' a zero-based line.
+        charIndex = ScriptRichTextBox.GetCharIndexFromPosition(New Point(1, 1))
+        firstLine = ScriptRichTextBox.GetLineFromCharIndex(charIndex)
 
-        tmpChar = ScriptRichTextBox.GetCharIndexFromPosition(New Point(Me.ClientRectangle.Width, Me.ClientRectangle.Height))
-        lastChar = ScriptRichTextBox.GetLineFromCharIndex(tmpChar)
+        charIndex = ScriptRichTextBox.GetCharIndexFromPosition(New Point(Me.ClientRectangle.Width, Me.ClientRectangle.Height))
+        lastLine = ScriptRichTextBox.GetLineFromCharIndex(charIndex)
 
         s = ""
-        For firstLine = firstChar To lastChar
-            s = s & CStr(firstLine + 1) & vbNewLine
+        For lineIndex = firstLine To lastLine
+            s = s & CStr(lineIndex + 1) & vbNewLine
         Next
 
         ' The label text is only reassigned when the visible range has moved, so scrolling within
         ' the same lines causes no repaint.
-        If s = tmpStr Then
+        If s = oldText Then
             Exit Sub        'If no change then don't update
         End If
 

@@ -49,7 +49,7 @@ Partial Class MainForm
     Friend WithEvents SaveAsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExportFileAsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RichTextFormatrtfToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents WebPAgehtmhtmlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WebPagehtmhtmlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FavoritesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ChangeFavoritesDirectoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
@@ -97,7 +97,7 @@ Partial Class MainForm
         Me.SaveAsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExportFileAsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RichTextFormatrtfToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.WebPAgehtmhtmlToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WebPagehtmhtmlToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator10 = New System.Windows.Forms.ToolStripSeparator()
         Me.PrintToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator11 = New System.Windows.Forms.ToolStripSeparator()
@@ -279,7 +279,7 @@ Partial Class MainForm
         Me.AttributesOfAFileGETFILEATTRToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SetAttributesOnAFileSETFILEATTRToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SizeOfAFileGETFILESIZEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VersionOfAFileGETFILEVERSIONToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReadALineFromAFileREADLINEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WriteALineToAFileWRITELINEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -526,7 +526,7 @@ Partial Class MainForm
         '
         'ExportFileAsToolStripMenuItem
         '
-        Me.ExportFileAsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RichTextFormatrtfToolStripMenuItem, Me.WebPAgehtmhtmlToolStripMenuItem})
+        Me.ExportFileAsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RichTextFormatrtfToolStripMenuItem, Me.WebPagehtmhtmlToolStripMenuItem})
         Me.ExportFileAsToolStripMenuItem.Name = "ExportFileAsToolStripMenuItem"
         Me.ExportFileAsToolStripMenuItem.Text = "&Export File As"
         '
@@ -535,11 +535,11 @@ Partial Class MainForm
         Me.RichTextFormatrtfToolStripMenuItem.Name = "RichTextFormatrtfToolStripMenuItem"
         Me.RichTextFormatrtfToolStripMenuItem.Text = "Rich Text Format (*.rtf)..."
         '
-        'WebPAgehtmhtmlToolStripMenuItem
+        'WebPagehtmhtmlToolStripMenuItem
         '
-        Me.WebPAgehtmhtmlToolStripMenuItem.Image = Global.Kixtarter.My.Resources.Resources.MenuIconExportHTML
-        Me.WebPAgehtmhtmlToolStripMenuItem.Name = "WebPAgehtmhtmlToolStripMenuItem"
-        Me.WebPAgehtmhtmlToolStripMenuItem.Text = "Web Page (*.htm;*.html)..."
+        Me.WebPagehtmhtmlToolStripMenuItem.Image = Global.Kixtarter.My.Resources.Resources.MenuIconExportHTML
+        Me.WebPagehtmhtmlToolStripMenuItem.Name = "WebPagehtmhtmlToolStripMenuItem"
+        Me.WebPagehtmhtmlToolStripMenuItem.Text = "Web Page (*.htm;*.html)..."
         '
         'ToolStripSeparator10
         '
@@ -1439,7 +1439,7 @@ Partial Class MainForm
         '
         'FileAndDirectoryInformationToolStripMenuItem
         '
-        Me.FileAndDirectoryInformationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenAFileOPENToolStripMenuItem, Me.CloseAFileCLOSEToolStripMenuItem, Me.CompareDateAndTimeOfTwoFilesCOMPAREFILETIMESToolStripMenuItem, Me.GetListOfFilesInADirectoryDIRToolStripMenuItem, Me.CheckIfAFileExistsEXISTToolStripMenuItem, Me.ReturnFirstAvailableFileHandleFREEFILEHANDLEToolStripMenuItem, Me.DiskSpaceAvailableGETDISKSPACEToolStripMenuItem, Me.AttributesOfAFileGETFILEATTRToolStripMenuItem, Me.SetAttributesOnAFileSETFILEATTRToolStripMenuItem, Me.SizeOfAFileGETFILESIZEToolStripMenuItem, Me.FateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem, Me.VersionOfAFileGETFILEVERSIONToolStripMenuItem, Me.ReadALineFromAFileREADLINEToolStripMenuItem, Me.WriteALineToAFileWRITELINEToolStripMenuItem, Me.ReadALineFromAProfileStringREADPROFILESTRINGToolStripMenuItem, Me.WriteALineToAProfileStringWRITEPROFILESTRINGToolStripMenuItem})
+        Me.FileAndDirectoryInformationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenAFileOPENToolStripMenuItem, Me.CloseAFileCLOSEToolStripMenuItem, Me.CompareDateAndTimeOfTwoFilesCOMPAREFILETIMESToolStripMenuItem, Me.GetListOfFilesInADirectoryDIRToolStripMenuItem, Me.CheckIfAFileExistsEXISTToolStripMenuItem, Me.ReturnFirstAvailableFileHandleFREEFILEHANDLEToolStripMenuItem, Me.DiskSpaceAvailableGETDISKSPACEToolStripMenuItem, Me.AttributesOfAFileGETFILEATTRToolStripMenuItem, Me.SetAttributesOnAFileSETFILEATTRToolStripMenuItem, Me.SizeOfAFileGETFILESIZEToolStripMenuItem, Me.DateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem, Me.VersionOfAFileGETFILEVERSIONToolStripMenuItem, Me.ReadALineFromAFileREADLINEToolStripMenuItem, Me.WriteALineToAFileWRITELINEToolStripMenuItem, Me.ReadALineFromAProfileStringREADPROFILESTRINGToolStripMenuItem, Me.WriteALineToAProfileStringWRITEPROFILESTRINGToolStripMenuItem})
         Me.FileAndDirectoryInformationToolStripMenuItem.Name = "FileAndDirectoryInformationToolStripMenuItem"
         Me.FileAndDirectoryInformationToolStripMenuItem.Text = "File And Directory Information"
         '
@@ -1493,10 +1493,10 @@ Partial Class MainForm
         Me.SizeOfAFileGETFILESIZEToolStripMenuItem.Name = "SizeOfAFileGETFILESIZEToolStripMenuItem"
         Me.SizeOfAFileGETFILESIZEToolStripMenuItem.Text = "Size of a file (GETFILESIZE)"
         '
-        'FateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem
+        'DateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem
         '
-        Me.FateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem.Name = "FateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem"
-        Me.FateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem.Text = "Date and time information of a file (GETFILETIME)"
+        Me.DateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem.Name = "DateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem"
+        Me.DateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem.Text = "Date and time information of a file (GETFILETIME)"
         '
         'VersionOfAFileGETFILEVERSIONToolStripMenuItem
         '

@@ -43,7 +43,7 @@ Partial Public Class MainForm
     ''' shorter array.
     ''' </summary>
     Private UndoBufferFilePathStringArray As String()
-    Private UndoBufferCursorPostionIntegerArray As Integer()
+    Private UndoBufferCursorPositionIntegerArray As Integer()
     ''' <summary>
     ''' Both undo counters start at 0, before anything has been recorded. Any index taken from them
     ''' into the undo arrays has to stay below the arrays' current length.

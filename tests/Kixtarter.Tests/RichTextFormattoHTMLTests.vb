@@ -29,7 +29,7 @@ Public Class RichTextFormattoHTMLTests
         Dim form = StartWithScript("; comment" & vbLf & "$x = 1")
         Try
             WhenDialogOpens(Sub(f) AnswerFileDialog(f, file))
-            form.WebPAgehtmhtmlToolStripMenuItem.PerformClick()
+            form.WebPagehtmhtmlToolStripMenuItem.PerformClick()
             Dim page = System.IO.File.ReadAllText(file)
             Assert.StartsWith("<", page)
             Assert.Contains("<html>", page)
