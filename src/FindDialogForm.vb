@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports VB = Microsoft.VisualBasic
 
 ''' <summary>
 ''' Find/replace dialog for MainForm.ScriptRichTextBox. Button captions double as state: "&amp;Find"
@@ -71,7 +70,6 @@ Public Class FindDialogForm
 
 
     Private Sub cmdReplace_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdReplace.Click
-        Dim sIgnore As Integer
         Dim sStartPos As Integer
         Dim sFindOptions As Integer
         Dim sResults As Integer
@@ -81,10 +79,6 @@ Public Class FindDialogForm
         IsReplaceBoolean = True
         'Remember last find (for replace option)
         strLastFind = txtFindMulti.Text
-        sIgnore = MainForm.ScriptRichTextBox.SelectionStart - 1
-        If sIgnore < 1 Then
-            sIgnore = 1
-        End If
         ' The first click only opens the replace panel and resizes the form; nothing is replaced
         ' until the next click.
         If cmdReplace.Text = "&Replace..." Then
@@ -280,7 +274,7 @@ Public Class FindDialogForm
 
         ' One line more than the setting, e.g. a setting of 3 gives 4 lines and a box height of 68
         ' (17 per line).
-        maxLines = CInt(My.Settings.GeneralFindLinesToDisplay + 1)
+        maxLines = My.Settings.GeneralFindLinesToDisplay + 1
 
         'Set multiline options
         If My.Settings.GeneralFindMultipleLines Then
@@ -338,24 +332,19 @@ Public Class FindDialogForm
         Me.AcceptButton = cmdReplace
     End Sub
     ''' <summary>
-    ''' Builds RichTextBoxFinds flags: WholeWord = 2, MatchCase = 4, Reverse = 16. The bits are
-    ''' distinct, so adding equals Or; Match Case plus Up gives 20.
+    ''' Builds RichTextBoxFinds flags. The bits are distinct, so adding equals Or.
     ''' </summary>
     Private Function ReturnFindOptions() As Integer
-        Const sFind As Integer = &H0
-        Const sFindWholeWord As Integer = &H2
-        Const sFindMatchCase As Integer = &H4
-        Const sFindDown As Integer = &H10
-        ReturnFindOptions = sFind
+        ReturnFindOptions = RichTextBoxFinds.None
         If chkMatchCase.Checked = True Then
-            ReturnFindOptions = ReturnFindOptions + sFindMatchCase
+            ReturnFindOptions = ReturnFindOptions + RichTextBoxFinds.MatchCase
         End If
         If chkWholeWord.Checked = True Then
-            ReturnFindOptions = ReturnFindOptions + sFindWholeWord
+            ReturnFindOptions = ReturnFindOptions + RichTextBoxFinds.WholeWord
         End If
-        ' 16 is RichTextBoxFinds.Reverse and is added only for Up; no flag means a forward search.
+        ' Reverse is added only for Up; no flag means a forward search.
         If optUp.Checked = True Then
-            ReturnFindOptions = ReturnFindOptions + sFindDown 'down by default (0)
+            ReturnFindOptions = ReturnFindOptions + RichTextBoxFinds.Reverse
         End If
     End Function
     ''' <summary>

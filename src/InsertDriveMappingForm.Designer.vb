@@ -17,7 +17,7 @@ Partial Class InsertDriveMappingForm
 	End Sub
 	'Required by the Windows Form Designer
 	Private components As System.ComponentModel.IContainer
-    Public WithEvents chkPersistantConnection As System.Windows.Forms.CheckBox
+    Public WithEvents chkPersistentConnection As System.Windows.Forms.CheckBox
     Public WithEvents txtUserName As System.Windows.Forms.TextBox
     Public WithEvents txtPassword As System.Windows.Forms.TextBox
     Public WithEvents chkConnectAsDifferentUser As System.Windows.Forms.CheckBox
@@ -58,7 +58,7 @@ Partial Class InsertDriveMappingForm
     'It can be modified using the Windows Form Designer.
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
-        Me.chkPersistantConnection = New System.Windows.Forms.CheckBox()
+        Me.chkPersistentConnection = New System.Windows.Forms.CheckBox()
         Me.txtUserName = New System.Windows.Forms.TextBox()
         Me.txtPassword = New System.Windows.Forms.TextBox()
         Me.chkConnectAsDifferentUser = New System.Windows.Forms.CheckBox()
@@ -100,21 +100,21 @@ Partial Class InsertDriveMappingForm
         Me.fraOtherOptions.SuspendLayout()
         Me.SuspendLayout()
         '
-        'chkPersistantConnection
+        'chkPersistentConnection
         '
-        Me.chkPersistantConnection.BackColor = System.Drawing.Color.White
-        Me.chkPersistantConnection.Checked = True
-        Me.chkPersistantConnection.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.chkPersistantConnection.Cursor = System.Windows.Forms.Cursors.Default
-        Me.chkPersistantConnection.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.chkPersistantConnection.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.chkPersistantConnection.Location = New System.Drawing.Point(8, 32)
-        Me.chkPersistantConnection.Name = "chkPersistantConnection"
-        Me.chkPersistantConnection.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.chkPersistantConnection.Size = New System.Drawing.Size(297, 17)
-        Me.chkPersistantConnection.TabIndex = 14
-        Me.chkPersistantConnection.Text = "Make this connection persistent across logins."
-        Me.chkPersistantConnection.UseVisualStyleBackColor = False
+        Me.chkPersistentConnection.BackColor = System.Drawing.Color.White
+        Me.chkPersistentConnection.Checked = True
+        Me.chkPersistentConnection.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.chkPersistentConnection.Cursor = System.Windows.Forms.Cursors.Default
+        Me.chkPersistentConnection.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.chkPersistentConnection.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.chkPersistentConnection.Location = New System.Drawing.Point(8, 32)
+        Me.chkPersistentConnection.Name = "chkPersistentConnection"
+        Me.chkPersistentConnection.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.chkPersistentConnection.Size = New System.Drawing.Size(297, 17)
+        Me.chkPersistentConnection.TabIndex = 14
+        Me.chkPersistentConnection.Text = "Make this connection persistent across logins."
+        Me.chkPersistentConnection.UseVisualStyleBackColor = False
         '
         'txtUserName
         '
@@ -548,7 +548,7 @@ Partial Class InsertDriveMappingForm
         'fraOtherOptions
         '
         Me.fraOtherOptions.BackColor = System.Drawing.Color.White
-        Me.fraOtherOptions.Controls.Add(Me.chkPersistantConnection)
+        Me.fraOtherOptions.Controls.Add(Me.chkPersistentConnection)
         Me.fraOtherOptions.Controls.Add(Me.txtUserName)
         Me.fraOtherOptions.Controls.Add(Me.txtPassword)
         Me.fraOtherOptions.Controls.Add(Me.chkConnectAsDifferentUser)

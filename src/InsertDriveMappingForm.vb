@@ -56,13 +56,13 @@ Public Class InsertDriveMappingForm
     End Sub
 
     Private Sub cmdBrowseForShare_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdBrowseForShare.Click
-        Dim frmFolderDialog As New FolderBrowserDialog
+        Dim myFolderDialog As New FolderBrowserDialog
 
-        frmFolderDialog.Description = "Select the network resource that you will map the drive to:"
-        frmFolderDialog.SelectedPath = My.Settings.PathsFavorites
-        If frmFolderDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        myFolderDialog.Description = "Select the network resource that you will map the drive to:"
+        myFolderDialog.SelectedPath = My.Settings.PathsFavorites
+        If myFolderDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' The chosen path is not checked here. A local path is rejected later by ShareNameOK.
-            txtSharedResource.Text = frmFolderDialog.SelectedPath
+            txtSharedResource.Text = myFolderDialog.SelectedPath
         End If
     End Sub
 
@@ -87,7 +87,7 @@ Public Class InsertDriveMappingForm
         If chkConnectAsDifferentUser.Checked = True Then
             strConstructedText = strConstructedText & " /USER:" & Trim(txtUserName.Text) & " /PASSWORD:" & Trim(txtPassword.Text)
         End If
-        If chkPersistantConnection.Checked = True Then
+        If chkPersistentConnection.Checked = True Then
             strConstructedText = strConstructedText & " /PERSISTENT"
         End If
 

@@ -37,7 +37,7 @@ Public Class InsertLogonDialogForm
     Private Sub cmdFinish_Click(eventSender As Object, eventArgs As EventArgs) Handles cmdFinish.Click
         ' Insert the banner code into the active window
 
-        Dim strOutputBuilder As String = ""
+        Dim strOutput As String = ""
         Dim bannerBorderStyle As String = ""
         ' optBlue is checked in the designer, so one colour letter is always set unless the user
         ' clears it.
@@ -92,28 +92,28 @@ Public Class InsertLogonDialogForm
         End If
 
         ' CLS clears the screen and the bare "?" starts a new output line before the banner.
-        strOutputBuilder = strOutputBuilder & "CLS"
-        strOutputBuilder = strOutputBuilder & vbCrLf & "?"
+        strOutput = strOutput & "CLS"
+        strOutput = strOutput & vbCrLf & "?"
 
         ' getting Color values
-        strOutputBuilder = strOutputBuilder + vbCrLf + "COLOR " + colorValues + "/n"
+        strOutput = strOutput + vbCrLf + "COLOR " + colorValues + "/n"
 
         ' Draw the Border
-        strOutputBuilder = strOutputBuilder + vbCrLf + ("? " + ControlChars.Quote + bannerBorderStyle + ControlChars.Quote)
+        strOutput = strOutput + vbCrLf + ("? " + ControlChars.Quote + bannerBorderStyle + ControlChars.Quote)
 
         ' Draw the header text
-        strOutputBuilder = strOutputBuilder + vbCrLf + ("? " + ControlChars.Quote + txtHeaderTitle.Text + ControlChars.Quote)
+        strOutput = strOutput + vbCrLf + ("? " + ControlChars.Quote + txtHeaderTitle.Text + ControlChars.Quote)
 
         ' Show day and date
-        strOutputBuilder = strOutputBuilder + vbCrLf + ("? " + ControlChars.Quote + "Today is " + ControlChars.Quote + " + @DAY + " + ControlChars.Quote + ", " + ControlChars.Quote + " + @MONTH + " + ControlChars.Quote + " " + ControlChars.Quote + " + @MDAYNO + " + ControlChars.Quote + "." + ControlChars.Quote)
+        strOutput = strOutput + vbCrLf + ("? " + ControlChars.Quote + "Today is " + ControlChars.Quote + " + @DAY + " + ControlChars.Quote + ", " + ControlChars.Quote + " + @MONTH + " + ControlChars.Quote + " " + ControlChars.Quote + " + @MDAYNO + " + ControlChars.Quote + "." + ControlChars.Quote)
 
         ' Draw the border before user information
-        strOutputBuilder = strOutputBuilder + vbCrLf + ("? " + ControlChars.Quote + bannerBorderStyle + ControlChars.Quote)
+        strOutput = strOutput + vbCrLf + ("? " + ControlChars.Quote + bannerBorderStyle + ControlChars.Quote)
 
         If chkUserName.Checked = True Then
 
             ' Print user full name
-            strOutputBuilder = strOutputBuilder + vbCrLf + ("? " + ControlChars.Quote + "Hello " + ControlChars.Quote + "  + @FULLNAME + " + ControlChars.Quote + "." + ControlChars.Quote)
+            strOutput = strOutput + vbCrLf + ("? " + ControlChars.Quote + "Hello " + ControlChars.Quote + "  + @FULLNAME + " + ControlChars.Quote + "." + ControlChars.Quote)
 
         End If
 
@@ -121,41 +121,41 @@ Public Class InsertLogonDialogForm
         If chkDomainName.Checked = True Then
 
             ' Print domain information
-            strOutputBuilder = strOutputBuilder + vbCrLf + ("? " + ControlChars.Quote + "You are logged onto the " + ControlChars.Quote + " + @DOMAIN + " + ControlChars.Quote + " domain as " + ControlChars.Quote + " + @USERID + " + ControlChars.Quote + "." + ControlChars.Quote)
+            strOutput = strOutput + vbCrLf + ("? " + ControlChars.Quote + "You are logged onto the " + ControlChars.Quote + " + @DOMAIN + " + ControlChars.Quote + " domain as " + ControlChars.Quote + " + @USERID + " + ControlChars.Quote + "." + ControlChars.Quote)
         Else
 
             ' Just print user ID
-            strOutputBuilder = strOutputBuilder + vbCrLf + ("? " + ControlChars.Quote + "You are logged on as " + ControlChars.Quote + " + @USERID + " + ControlChars.Quote + "." + ControlChars.Quote)
+            strOutput = strOutput + vbCrLf + ("? " + ControlChars.Quote + "You are logged on as " + ControlChars.Quote + " + @USERID + " + ControlChars.Quote + "." + ControlChars.Quote)
         End If
 
         If chkPrivilegeLevel.Checked = True Then
 
             ' Print privilege level
-            strOutputBuilder = strOutputBuilder + vbCrLf + ("? " + ControlChars.Quote + "Your access level in the domain is " + ControlChars.Quote + " + @PRIV + " + ControlChars.Quote + "." + ControlChars.Quote)
+            strOutput = strOutput + vbCrLf + ("? " + ControlChars.Quote + "Your access level in the domain is " + ControlChars.Quote + " + @PRIV + " + ControlChars.Quote + "." + ControlChars.Quote)
 
         End If
 
 
         ' calculate the days left before the password expires
-        strOutputBuilder = strOutputBuilder + vbCrLf + ("$expire = (@MAXPWAGE - @PWAGE - 1)")
+        strOutput = strOutput + vbCrLf + ("$expire = (@MAXPWAGE - @PWAGE - 1)")
 
         ' The $expire line above is written whether or not this box is checked; only the message
         ' depends on it. With @MAXPWAGE 42 and @PWAGE 10, $expire is 31.
         If chkPasswordInfo.Checked = True Then
 
             ' Show the days left before password will expire
-            strOutputBuilder = strOutputBuilder + vbCrLf + ("? " + ControlChars.Quote + "Your password is " + ControlChars.Quote + " + @PWAGE + " + ControlChars.Quote + " days old and will expire in " + ControlChars.Quote + " + $expire + " + ControlChars.Quote + " days." + ControlChars.Quote)
+            strOutput = strOutput + vbCrLf + ("? " + ControlChars.Quote + "Your password is " + ControlChars.Quote + " + @PWAGE + " + ControlChars.Quote + " days old and will expire in " + ControlChars.Quote + " + $expire + " + ControlChars.Quote + " days." + ControlChars.Quote)
         End If
 
         ' Draw the bottom border
-        strOutputBuilder = strOutputBuilder + vbCrLf + ("? " + ControlChars.Quote + bannerBorderStyle + ControlChars.Quote)
+        strOutput = strOutput + vbCrLf + ("? " + ControlChars.Quote + bannerBorderStyle + ControlChars.Quote)
 
         ' Resets the console colour so the rest of the script does not keep the banner colour.
-        strOutputBuilder = strOutputBuilder & vbCrLf & "COLOR w/n"
-        strOutputBuilder = strOutputBuilder & vbCrLf & "?"
+        strOutput = strOutput & vbCrLf & "COLOR w/n"
+        strOutput = strOutput & vbCrLf & "?"
 
         ' Insert the text
-        TextToInsert = strOutputBuilder
+        TextToInsert = strOutput
         DocumentChangedBoolean = True
 
 

@@ -8,7 +8,6 @@ Public Class InsertMessageBoxForm
     ''' Kept between 0 and 5 by SetupButtons, which disables Back at 0 and Next above 4.
     ''' </summary>
     Dim intStepNumber As Integer
-    Dim intIcontoDisplay As Short
 
     Private mCancelClicked As Boolean
     ''' <summary>
@@ -54,10 +53,6 @@ Public Class InsertMessageBoxForm
         Dim strTextToInsert As String
 
         strTextToInsert = ""
-
-        If intIcontoDisplay = 0 Then
-            intIcontoDisplay = 1
-        End If
 
         ' Empty boxes are filled with placeholder text, so the inserted line never has an empty
         ' variable, message or title.

@@ -1,5 +1,3 @@
-Imports VB = Microsoft.VisualBasic
-
 Public Class InsertScriptHeaderForm
     Inherits System.Windows.Forms.Form
 
@@ -52,7 +50,7 @@ Public Class InsertScriptHeaderForm
     Private Sub frmInsertScriptHeaderWizard_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         ' Today has no time part, so CStr yields just the date in the current culture's short
         ' format.
-        txtDate.Text = CStr(VB.Today)
+        txtDate.Text = CStr(Today)
 
         If My.Settings.NewScriptUseAuthor = True Then
             txtAuthor.Text = My.Settings.NewScriptAuthorName

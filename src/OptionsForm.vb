@@ -190,12 +190,12 @@ Public Class OptionsForm
 
     Private Sub ChangeColor(ByVal myTextbox As TextBox, ByVal myColorbox As Windows.Forms.Label)
 
-        Dim myColorDilaog As New ColorDialog
+        Dim myColorDialog As New ColorDialog
 
         ' No dialog opens before the form is first activated.
         If isLoading Then Exit Sub
 
-        With myColorDilaog
+        With myColorDialog
             .AnyColor = True
             .AllowFullOpen = True
             .Color = myTextbox.ForeColor
@@ -204,10 +204,10 @@ Public Class OptionsForm
 
         ' Only OK changes anything. The sample textbox ForeColor is the working copy that Save
         ' writes to the Color settings.
-        If myColorDilaog.ShowDialog = DialogResult.OK Then
+        If myColorDialog.ShowDialog = DialogResult.OK Then
             myColorChanged = True
-            myTextbox.ForeColor = myColorDilaog.Color
-            myColorbox.BackColor = myColorDilaog.Color
+            myTextbox.ForeColor = myColorDialog.Color
+            myColorbox.BackColor = myColorDialog.Color
         End If
 
     End Sub
@@ -251,7 +251,7 @@ Public Class OptionsForm
         'Font
         lblCurrentFont.Font = NormalRichTextFont
         ' Shown as name and size, for example "Lucida Console,9.75".
-        lblCurrentFont.Text = String.Format(My.Application.Culture, NormalRichTextFont.Name.ToString & "," & NormalRichTextFont.SizeInPoints.ToString)
+        lblCurrentFont.Text = NormalRichTextFont.Name & "," & NormalRichTextFont.SizeInPoints
 
     End Sub
 
@@ -337,7 +337,7 @@ Public Class OptionsForm
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
 
-        Dim myCompatibility As Boolean
+        Dim myCompatibilityChanged As Boolean
 
         'Set these first.  This turns off TextChanged events to it loads faster.
         ConvertMacrosBoolean = chkAutoConvertMacrosToUppercase.Checked
@@ -353,7 +353,7 @@ Public Class OptionsForm
         ' Compared against the value read in Load, so switching away and back again counts as no
         ' change.
         If intOldCompatibility <> CompatibilityVersionInteger Then
-            myCompatibility = True
+            myCompatibilityChanged = True
         End If
 
         'General
@@ -428,7 +428,7 @@ Public Class OptionsForm
         My.Settings.ForceConversionOfSpacesInHTML = ConvertSpacesToNonBreakingCheckBox.Checked
 
         'We need to know the compatibility version changed or if we just need to redo the coloring
-        If myCompatibility Then
+        If myCompatibilityChanged Then
             CompatibilityChange = True
             ColorChange = True
         ElseIf myColorChanged Then

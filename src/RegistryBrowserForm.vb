@@ -54,7 +54,7 @@ Public Class RegistryBrowserForm
     End Property
 #End Region
 
-    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub RegistryBrowserForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Call SetupColumnHeaders()
 
         ' This is read in Load, so KeyOnly must be set before the dialog is shown. Without it,
@@ -70,7 +70,7 @@ Public Class RegistryBrowserForm
         End If
     End Sub
 
-    Private Sub frmMain_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub RegistryBrowserForm_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' This code looks complex but it accomplishes the following end task:
         ' Initialize the radio buttons on the form based on an initial key.
         ' Note that this approach does not require any button clicked events to
@@ -167,8 +167,8 @@ Public Class RegistryBrowserForm
     Private Sub tvRegistryKeys_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tvRegistryKeys.AfterSelect
         Dim openKey As RegistryKey
         Dim nodeText As String
-        Dim arrayOfStrings() As String
-        Dim currVal As Integer = 0
+        Dim valueNames() As String
+        Dim rowIndex As Integer = 0
 
         If isLoading Then
             Exit Sub
@@ -203,16 +203,16 @@ Public Class RegistryBrowserForm
             ' Everything after the first backslash is the path relative to the hive:
             ' "HKEY_CURRENT_USER\Software\X" opens "Software\X", and the hive's own node opens "".
             Using valuesKey As RegistryKey = openKey.OpenSubKey(Mid(nodeText, 1 + InStr(nodeText & "\", "\")))
-                arrayOfStrings = valuesKey.GetValueNames()
+                valueNames = valuesKey.GetValueNames()
             End Using
-            Array.Sort(arrayOfStrings)
+            Array.Sort(valueNames)
 
-            If arrayOfStrings.Length > 0 Then
+            If valueNames.Length > 0 Then
                 Dim currName As String
                 Dim currValue As String
                 Dim currKey As RegistryKey
 
-                For Each currName In arrayOfStrings
+                For Each currName In valueNames
                     ' GetValue needs the real name. The default value's name is the empty string,
                     ' which is only displayed as "(default)".
                     Dim valueName As String = currName
@@ -237,9 +237,9 @@ Public Class RegistryBrowserForm
                         currValue = "Error getting value"
                     End Try
 
-                    lvValues.Items(currVal).SubItems.Add(currValue)
+                    lvValues.Items(rowIndex).SubItems.Add(currValue)
 
-                    currVal += 1
+                    rowIndex += 1
 
                 Next
             Else

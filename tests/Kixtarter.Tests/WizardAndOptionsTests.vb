@@ -156,7 +156,7 @@ Public Class WizardAndOptionsTests
                                   End Sub)
                     f.cmdFinish.PerformClick()
                     header = f.lblHeader.Text
-                    f.chkPersistantConnection.Checked = False
+                    f.chkPersistentConnection.Checked = False
                     f.cmdCancel.PerformClick()
                 End Sub)
             form.DriveMappingToolStripMenuItem.PerformClick()
@@ -293,11 +293,11 @@ Public Class WizardAndOptionsTests
                                                    b.tvRegistryKeys.SelectedNode = software.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text.Equals("WizardTest", StringComparison.OrdinalIgnoreCase))
                                                    Return b.lvValues.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Greeting")
                                                End Function
-                            CallPrivate(b, "frmMain_Activated", b, EventArgs.Empty)
+                            CallPrivate(b, "RegistryBrowserForm_Activated", b, EventArgs.Empty)
                             shownValue = showGreeting().SubItems(1).Text
                             ' another hive replaces the listed values and stays when the browser is activated again
                             b.rbHKEY_USERS.Checked = True
-                            CallPrivate(b, "frmMain_Activated", b, EventArgs.Empty)
+                            CallPrivate(b, "RegistryBrowserForm_Activated", b, EventArgs.Empty)
                             pickedHiveKept = b.rbHKEY_USERS.Checked AndAlso b.lvValues.Items.Count = 0
                             Dim item = showGreeting()
                             item.Selected = True
