@@ -204,49 +204,43 @@ Public Class RegistryBrowserForm
             ' "HKEY_CURRENT_USER\Software\X" opens "Software\X", and the hive's own node opens "".
             Using valuesKey As RegistryKey = openKey.OpenSubKey(Mid(nodeText, 1 + InStr(nodeText & "\", "\")))
                 valueNames = valuesKey.GetValueNames()
+                Array.Sort(valueNames)
+
+                If valueNames.Length > 0 Then
+                    Dim currName As String
+                    Dim currValue As String
+
+                    For Each currName In valueNames
+                        ' GetValue needs the real name. The default value's name is the empty string,
+                        ' which is only displayed as "(default)".
+                        Dim valueName As String = currName
+
+                        If currName = "" Then
+                            currName = "(default)"
+                        End If
+
+                        lvValues.Items.Add(currName)
+
+                        Try
+                            ' GetValue returns an Object that is converted to String here. A DWORD of
+                            ' 1 shows as "1", but binary and multi-string data cannot convert, so the
+                            ' Catch shows "Error getting value".
+                            currValue = valuesKey.GetValue(valueName)
+                        Catch
+                            currValue = "Error getting value"
+                        End Try
+
+                        lvValues.Items(rowIndex).SubItems.Add(currValue)
+
+                        rowIndex += 1
+
+                    Next
+                Else
+
+                    lvValues.Items.Add("No values found")
+
+                End If
             End Using
-            Array.Sort(valueNames)
-
-            If valueNames.Length > 0 Then
-                Dim currName As String
-                Dim currValue As String
-                Dim currKey As RegistryKey
-
-                For Each currName In valueNames
-                    ' GetValue needs the real name. The default value's name is the empty string,
-                    ' which is only displayed as "(default)".
-                    Dim valueName As String = currName
-
-                    If currName = "" Then
-                        currName = "(default)"
-                    End If
-
-                    lvValues.Items.Add(currName)
-
-                    ' This open sits outside the inner Try. If it fails, the outer Catch appends
-                    ' "Error accessing key" below the rows already added.
-                    currKey = openKey.OpenSubKey(Mid(nodeText, 1 + InStr(nodeText & "\", "\")))
-
-                    Try
-                        ' GetValue returns an Object that is converted to String here. A DWORD of
-                        ' 1 shows as "1", but binary and multi-string data cannot convert, so the
-                        ' Catch shows "Error getting value".
-                        currValue = currKey.GetValue(valueName)
-                        currKey.Close()
-                    Catch
-                        currValue = "Error getting value"
-                    End Try
-
-                    lvValues.Items(rowIndex).SubItems.Add(currValue)
-
-                    rowIndex += 1
-
-                Next
-            Else
-
-                lvValues.Items.Add("No values found")
-
-            End If
 
         Catch ex As Exception
             lvValues.Items.Add("Error accessing key")
